@@ -1,0 +1,146 @@
+Namespace H1001BMT
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Public Class CustomerForm
+    Inherits System.Windows.Forms.Form
+
+    'ウィンドウ フォーム デザイナで必要です。
+    Private components As System.ComponentModel.IContainer
+
+    Friend WithEvents lbl自由３ As System.Windows.Forms.Label
+    Friend WithEvents txt自由２ As NnsTextBox.NnsTextBox
+    Friend WithEvents lbl自由２ As System.Windows.Forms.Label
+    Friend WithEvents txt自由１ As NnsTextBox.NnsTextBox
+    Friend WithEvents lbl自由１ As System.Windows.Forms.Label
+    Friend WithEvents lbl自由名６ As System.Windows.Forms.Label
+    Friend WithEvents txtメールアドレス１ As nnsTextBox.NnsTextBox
+    Friend WithEvents lblメールアドレス１ As System.Windows.Forms.Label
+    Friend WithEvents txtDM As nnsTextBox.NnsTextBox
+    Friend WithEvents lblDM As System.Windows.Forms.Label
+    Friend WithEvents txt累計ﾎﾟｲﾝﾄ As nnsTextBox.NnsTextBox
+    Friend WithEvents lbl累計ﾎﾟｲﾝﾄ As System.Windows.Forms.Label
+    Friend WithEvents txtKFLG As nnsTextBox.NnsTextBox
+    Friend WithEvents lblKFLG As System.Windows.Forms.Label
+    Friend WithEvents lbl口座番号 As System.Windows.Forms.Label
+    Friend WithEvents lbl口座区分 As System.Windows.Forms.Label
+    Friend WithEvents lbl支店コード As System.Windows.Forms.Label
+    Friend WithEvents lbl銀行コード As System.Windows.Forms.Label
+    Friend WithEvents lbl顧客名2 As System.Windows.Forms.Label
+    Friend WithEvents lbl売価区分名 As System.Windows.Forms.Label
+    Friend WithEvents lblKEI_REN_ｺﾒﾝﾄ As System.Windows.Forms.Label
+    Friend WithEvents lblTel_REN_ｺﾒﾝﾄ As System.Windows.Forms.Label
+    Friend WithEvents lblKEI_REN As System.Windows.Forms.Label
+    Friend WithEvents lblTEL_REN As System.Windows.Forms.Label
+    Friend WithEvents lbl消費計算コメント As System.Windows.Forms.Label
+    Friend WithEvents lbl消費区分コメント As System.Windows.Forms.Label
+    Friend WithEvents lblUKAICD As System.Windows.Forms.Label
+    Friend WithEvents lblUKAINM As System.Windows.Forms.Label
+    Friend WithEvents lblULASTDATE As System.Windows.Forms.Label
+    Friend WithEvents lblUTORICD As System.Windows.Forms.Label
+    Friend WithEvents lblUTENNM As System.Windows.Forms.Label
+    Friend WithEvents lblUTENCD As System.Windows.Forms.Label
+    Friend WithEvents lbl顧客区分名 As System.Windows.Forms.Label
+    Friend WithEvents lbl備考2 As System.Windows.Forms.Label
+    Friend WithEvents txt備考2 As NnsTextBox.NnsTextBox
+    Friend WithEvents lbl携帯区分 As System.Windows.Forms.Label
+    Friend WithEvents lbl携帯区分_コメント As System.Windows.Forms.Label
+    Friend WithEvents lbl口座区分_s As System.Windows.Forms.Label
+
+#Region "モジュール内クラス定義"
+
+    '処理区分
+    Const フリー As Integer = 0
+    ''' <summary>
+    ''' These values are kept in mint処理区分 and must stay distinct from one another. フリー is 0, which
+    ''' is also the value mint処理区分 holds before anything is assigned. Constants declared without a
+    ''' modifier inside a class are Private.
+    ''' </summary>
+    Const 新規 As Integer = 1
+    Const 変更 As Integer = 2
+    Const 削除 As Integer = 3
+    Const 出力 As Integer = 4
+    Const 印字 As Integer = 5
+    Const 設定 As Integer = 6
+    Const 消去 As Integer = 7
+
+#End Region
+
+#Region "モジュール内部変数定義"
+
+    ''' <summary>
+    ''' This holds one of the 処理区分 constants above. Because an Integer field starts at 0, a new form
+    ''' begins in フリー until this is set.
+    ''' </summary>
+    Private mint処理区分 As Integer
+
+    ''' <summary>
+    ''' This starts at 0. Nothing in these declarations ties it to the length of mudt項目Data or
+    ''' mbln有効, so code that loops up to it must size those arrays to match.
+    ''' </summary>
+    Private mintMax_項目 As Integer
+
+    '【項目Ｄａｔａ】
+    Private mudt項目Data() As 項目
+    ''' <summary>
+    ''' This is Public, so code outside the form can read or replace it. Like mudt項目Data, it is
+    ''' Nothing until it is allocated.
+    ''' </summary>
+    Public mbln有効() As Boolean
+
+    ''' <summary>
+    ''' Dim at class level declares a Private field, the same as the Private declarations around it.
+    ''' Both file names and the encoding are Nothing until assigned.
+    ''' </summary>
+    Dim mstr画面定義_File As String   '画面定義ファイル
+    Dim mstrXml画面定義_File As String
+    Dim Shift_JIS As System.Text.Encoding
+
+    ''' <summary>
+    ''' This is Public, unlike the serializer below, which is private to the form. Both are Nothing
+    ''' until assigned.
+    ''' </summary>
+    Public mXml画面定義 As XmlData
+    Dim serializer As System.Xml.Serialization.XmlSerializer
+
+#End Region
+
+#Region "フォーム内部変数定義"
+
+    '------------------------------------------------------------
+    '   フォーム内部配列（TextBox, Keyのコントロールｸﾞﾙｰﾌﾟ）
+    '------------------------------------------------------------
+    Private cntTextBox() As TextBox
+    ''' <summary>
+    ''' This is Nothing until allocated.
+    ''' </summary>
+    Private Fkey() As Boolean
+    Private mblnChk_Cancel As Boolean   'CancelButtonがクリックされた時にTrue
+
+    '------------------------------------------------------------
+    '   ErrOnフラグ
+    '------------------------------------------------------------
+    Private mblnERR_On As Boolean
+    ''' <summary>
+    ''' This starts False, as do the other Boolean flags in this region.
+    ''' </summary>
+    Private mblnFButton_On As Boolean
+
+    Private mblnEnd As Boolean      ' 再表示条件
+
+    ''' <summary>
+    ''' These two references are Nothing until assigned.
+    ''' </summary>
+    Private mconCONTROL As Control
+    Private mlbl処理区分 As Label
+
+    ''' <summary>
+    ''' Each of these four starts at 0 until set.
+    ''' </summary>
+    Private mintLastFieldOfMain As Integer
+    Private mintLastFieldOfAttr As Integer
+    Private mintLastFieldOfKake As Integer
+    Private mintLastFieldOfEtc As Integer
+
+#End Region
+
+End Class
+End Namespace
