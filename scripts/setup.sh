@@ -7,3 +7,13 @@ if [ -n "$missing" ]; then
     apt-get update -qq
     DEBIAN_FRONTEND=noninteractive apt-get install -y -qq $missing >/dev/null
 fi
+
+# PostgreSQL を起動し、利用者 h1001bmt とデータベース h1001bmt を作り、db/ を読み込む
+cd "$(dirname "$0")/.."
+pg_ctlcluster "$(ls /etc/postgresql | sort -n | tail -1)" main start 2>/dev/null || true
+until pg_isready -q -h localhost; do sleep 1; done
+su postgres -c "psql -qtAc \"SELECT 1 FROM pg_roles WHERE rolname='h1001bmt'\"" | grep -q 1 ||
+    su postgres -c "psql -qc \"CREATE ROLE h1001bmt LOGIN PASSWORD 'h1001bmt'\""
+su postgres -c "psql -qtAc \"SELECT 1 FROM pg_database WHERE datname='h1001bmt'\"" | grep -q 1 ||
+    su postgres -c "createdb -O h1001bmt h1001bmt"
+PGPASSWORD=h1001bmt psql -q -h localhost -U h1001bmt -d h1001bmt -v ON_ERROR_STOP=1 -f db/schema.sql -f db/data.sql

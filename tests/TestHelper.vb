@@ -1,6 +1,44 @@
-'テスト用: フォームのコントロールを名前で取り出す（Private のコントロールも読めるように）
+'テスト用の道具
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
 Friend Module TestHelper
+
+    'フォームのコントロールを名前で取り出す（Private のコントロールも読めるように）
     Friend Function fncCtl(frm As Form, strName As String) As Control
         Return frm.Controls.Find(strName, True)(0)
     End Function
+
+    '同梱の設定ファイルの写しを作る（閉じる時の書き戻しで同梱のものを変えないように）
+    Friend Function fnc設定_File() As String
+        Dim strFile As String = IO.Path.GetTempFileName()
+        IO.File.Copy(IO.Path.Combine(Application.StartupPath, "H1001BMT初期設定.xml"), strFile, True)
+        Return strFile
+    End Function
+
+    'Sub Main と同じ初期処理をしてから顧客フォームを表示する
+    Friend Function fnc顧客画面(Optional str設定_File As String = Nothing) As CustomerForm
+        ModH1001BMT_Main.sub初期処理(If(str設定_File, fnc設定_File()))
+        Return fnc表示(New CustomerForm)
+    End Function
+
+    Friend Function fnc表示(frm As CustomerForm) As CustomerForm
+        frm.Show()
+        Application.DoEvents()
+        Return frm
+    End Function
+
+    '画面定義ファイルを変えて顧客フォームを表示し、定義を元に戻す
+    Friend Function fnc顧客画面_定義変更(sub変更 As Action(Of List(Of Xml.Linq.XElement))) As CustomerForm
+        Dim str定義 = IO.Path.Combine(Application.StartupPath, "H1001BMT画面定義.xml")
+        Dim str元 = IO.File.ReadAllText(str定義)
+        Dim doc = Xml.Linq.XDocument.Parse(str元)
+        sub変更(doc.Root.Element("項目Data").Elements("項目").ToList)
+        Try
+            doc.Save(str定義)
+            Return fnc顧客画面()
+        Finally
+            IO.File.WriteAllText(str定義, str元)
+        End Try
+    End Function
+
 End Module

@@ -1,4 +1,4 @@
-Namespace CustomerForms
+Namespace H1001BMT
     Partial Public Class CustomerForm
         Inherits System.Windows.Forms.Form
 

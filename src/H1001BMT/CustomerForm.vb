@@ -142,5 +142,122 @@ Partial Public Class CustomerForm
 
 #End Region
 
+#Region "フォーム初期処理"
+
+    Private Const F終了 As Integer = 1
+
+    Private Sub CustomerForm_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+        Dim lstTextBox As New List(Of TextBox)
+
+        '---初期表示
+        CntHP.mcntHP_Init()
+        CntFP.mcntFP_Init()
+        Me.CntHP.mcntHP_NAME(0) = "顧客マスター メンテナンス"
+        CntHP.mcntHP_Disp()
+
+        '--ファンクションキー
+        CntFP.mcntFPintF_FUNC(0) = True
+        CntFP.mcntFPintF_FUNC(F終了) = True
+        CntFP.mcntFPstrL_NAME(F終了) = "F1"
+        CntFP.mcntFPstrB_NAME(F終了) = "終了"
+        CntFP.mcntFPcolBColor(F終了) = Color.LightCoral
+        CntFP.mcntFPcolFColor(F終了) = Color.Black
+        ReDim Fkey(24)
+        For I As Integer = 1 To 24
+            Fkey(I) = CntFP.mcntFPintF_FUNC(I)
+        Next I
+        CntFP.cntsubFP_Disp(1)
+
+        mlbl処理区分 = Me.lbl処理区分
+
+        '--画面定義の読込
+        mstrXml画面定義_File = IO.Path.Combine(Application.StartupPath, "H1001BMT画面定義.xml")
+        serializer = New System.Xml.Serialization.XmlSerializer(GetType(XmlData))
+        Using sr As New IO.StreamReader(mstrXml画面定義_File)
+            mXml画面定義 = serializer.Deserialize(sr)
+        End Using
+        mintMax_項目 = 83
+        ReDim mudt項目Data(mintMax_項目)
+        mXml画面定義.項目Data.CopyTo(mudt項目Data, 1)
+        ReDim mbln有効(mintMax_項目)
+
+        '--項目番号を Tag に持つテキストボックスにイベントを関連付ける
+        Call subTextBox_Find(Me, lstTextBox)
+        cntTextBox = lstTextBox.ToArray
+        For Each txt As TextBox In cntTextBox
+            AddHandler txt.GotFocus, AddressOf subTextBox_GotFocus
+            AddHandler txt.Leave, AddressOf subTextBox_Leave
+            AddHandler txt.MouseClick, AddressOf subTextBox_MouseClick
+        Next
+        AddHandler Me.FormClosed, AddressOf mFrmH1001BMT_FormClosed
+
+        Call sub画面項目セット処理()
+    End Sub
+
+    Private Sub subTextBox_Find(ByVal ctlParent As Control, ByVal lstTextBox As List(Of TextBox))
+        For Each ctl As Control In ctlParent.Controls
+            If TypeOf ctl Is TextBox AndAlso IsNumeric(ctl.Tag) Then
+                lstTextBox.Add(ctl)
+            End If
+            Call subTextBox_Find(ctl, lstTextBox)
+        Next
+    End Sub
+
+#End Region
+
+#Region "フォームキー処理"
+
+    Private Sub CustomerForm_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
+        'F1～F12
+        If e.KeyCode >= 112 And e.KeyCode <= 123 Then
+            CntFP.cntFkey_Down_Chk(e.KeyCode - 111)
+        End If
+    End Sub
+
+    Private Sub CntFP_cntFkey_Down(ByVal e As Integer) Handles CntFP.cntFkey_Down
+        Select Case e
+            Case F終了
+                Me.Close()
+        End Select
+    End Sub
+
+#End Region
+
+#Region "名称取得"
+
+    'その他名（無い時 Nothing）
+    Private Function fncGetSName(ByVal intMain As Integer, ByVal lngSub As Long) As String
+        With gobjSname
+            Call .subその他名_Clear_All()
+            .mudtSNAME(0).mintKAISYA = gintIni会社
+            .mudtSNAME(0).mintMAIN = intMain
+            .mudtSNAME(0).mlngSUB = lngSub
+            '名称共通呼出
+            If .fncその他名_get() Then
+                Return .mudtSNAME(0).mstrNAME
+            End If
+        End With
+        Return Nothing
+    End Function
+
+    Private Function fncGet顧客名(ByVal lngCode As Long) As String
+        Return gobjKmf.fnc名称_get(gintIni会社, lngCode)
+    End Function
+
+    Private Function fncGetTenpoName(ByVal lngCode As Long) As String
+        Return gobjTenpo.fnc名称_get(gintIni会社, lngCode)
+    End Function
+
+    Private Function fncGetTantoName(ByVal lngCode As Long) As String
+        Return gobjTanto.fnc名称_get(gintIni会社, lngCode)
+    End Function
+
+    '口座区分のコメント
+    Private Sub Sub口座区分_Syori_Main()
+        lbl口座区分_s.Text = "1:普通,2:当座"
+    End Sub
+
+#End Region
+
 End Class
 End Namespace
