@@ -1,12 +1,13 @@
 #!/usr/bin/env bash
 # 足りないものを入れる: Debian パッケージ（mono, Xvfb, 日本語フォント, PostgreSQL）
 set -e
-pkgs="mono-complete xvfb xauth fonts-noto-cjk postgresql"
+pkgs="mono-complete xvfb xauth fonts-noto-cjk fonts-ipafont-gothic postgresql"
 missing=$(for p in $pkgs; do dpkg -s "$p" >/dev/null 2>&1 || echo "$p"; done)
 if [ -n "$missing" ]; then
     apt-get update -qq
     DEBIAN_FRONTEND=noninteractive apt-get install -y -qq $missing >/dev/null
 fi
+cmp -s "$(dirname "$0")/fonts.conf" /etc/fonts/local.conf || { cp "$(dirname "$0")/fonts.conf" /etc/fonts/local.conf; fc-cache -f >/dev/null; }
 
 # PostgreSQL を起動し、利用者 h1001bmt とデータベース h1001bmt を作り、db/ を読み込む
 cd "$(dirname "$0")/.."

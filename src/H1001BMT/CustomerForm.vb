@@ -145,6 +145,7 @@ Partial Public Class CustomerForm
 #Region "フォーム初期処理"
 
     Private Const F終了 As Integer = 1
+    Private Const F新規 As Integer = 2
 
     Private Sub CustomerForm_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         Dim lstTextBox As New List(Of TextBox)
@@ -158,10 +159,15 @@ Partial Public Class CustomerForm
         '--ファンクションキー
         CntFP.mcntFPintF_FUNC(0) = True
         CntFP.mcntFPintF_FUNC(F終了) = True
+        CntFP.mcntFPintF_FUNC(F新規) = True
         CntFP.mcntFPstrL_NAME(F終了) = "F1"
+        CntFP.mcntFPstrL_NAME(F新規) = "F2"
         CntFP.mcntFPstrB_NAME(F終了) = "終了"
+        CntFP.mcntFPstrB_NAME(F新規) = "新規"
         CntFP.mcntFPcolBColor(F終了) = Color.LightCoral
+        CntFP.mcntFPcolBColor(F新規) = Color.LightGreen
         CntFP.mcntFPcolFColor(F終了) = Color.Black
+        CntFP.mcntFPcolFColor(F新規) = Color.Black
         ReDim Fkey(24)
         For I As Integer = 1 To 24
             Fkey(I) = CntFP.mcntFPintF_FUNC(I)
@@ -192,6 +198,8 @@ Partial Public Class CustomerForm
         AddHandler Me.FormClosed, AddressOf mFrmH1001BMT_FormClosed
 
         Call sub画面項目セット処理()
+        '配置中に立てた取消フラグを戻し、最初の入力からコードを確かめる
+        mblnChk_Cancel = False
     End Sub
 
     Private Sub subTextBox_Find(ByVal ctlParent As Control, ByVal lstTextBox As List(Of TextBox))
@@ -218,6 +226,10 @@ Partial Public Class CustomerForm
         Select Case e
             Case F終了
                 Me.Close()
+            Case F新規
+                mint処理区分 = 新規
+                mlbl処理区分.Text = "新規"
+                Call subSetDefault()
         End Select
     End Sub
 
