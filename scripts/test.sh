@@ -8,4 +8,4 @@ packages=$(dotnet nuget locals global-packages -l | sed 's/^global-packages: //'
 # 実行ファイルの場所（Application.StartupPath）が画面定義と設定ファイルの隣になるよう、ランナーを写して走らせる
 cp "$packages"/xunit.runner.console/2.9.3/tools/net48/*.* tests/bin/Debug/net48/
 export MONO_IOMAP=all
-xvfb-run -a mono tests/bin/Debug/net48/xunit.console.exe tests/bin/Debug/net48/Tests.dll
+xvfb-run -a mono tests/bin/Debug/net48/xunit.console.exe tests/bin/Debug/net48/Tests.dll -noappdomain

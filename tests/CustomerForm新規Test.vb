@@ -1,14 +1,9 @@
 Public Class CustomerForm新規Test
 
-    'F キー帯から処理を起こす（キーを押した時と同じ道筋）
-    Private Sub subFkey(frm As CustomerForm, intKey As Integer)
-        CType(fncCtl(frm, "CntFP"), cntFkeyPanel.cntFkeyPanel).cntFkey_Down_Chk(intKey)
-        Application.DoEvents()
-    End Sub
-
     <Fact>
     Public Sub F2新規は初期値と名称と有効日を入れる()
         Dim frm = fnc顧客画面()
+        gintPoint_ChgType = 0
         Try
             fncCtl(frm, "txt顧客コード").Text = "1002"
             subFkey(frm, 2)
@@ -87,6 +82,7 @@ Public Class CustomerForm新規Test
             sub入力(frm, "tabメイン", "txt入会日", "2020/04/01", "txt有効日")
             Assert.Equal("", fncCtl(frm, "txt有効日").Text)
 
+            gintPoint_ChgType = 0
             subFkey(frm, 2)
             sub入力(frm, "tabメイン", "txt入会日", "2020/04/01", "txt有効日")
             Assert.Equal("2022/04/01", fncCtl(frm, "txt有効日").Text)

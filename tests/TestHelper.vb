@@ -41,4 +41,47 @@ Friend Module TestHelper
         End Try
     End Function
 
+    'モーダルの画面に順に答える（モーダルの間も動くタイマーで、型名が合う画面が開いたら答える）
+    '（前のテストの答え残りが次のテストの画面に答えないよう、新しい答えを置く時に前のタイマーを止める）
+    Private mtmr応答 As Timer
+
+    Friend Sub sub応答(ParamArray 応答() As (strType As String, subAction As Action(Of Form)))
+        Dim queue As New Queue(Of (strType As String, subAction As Action(Of Form)))(応答)
+        Dim done As New HashSet(Of Form)
+        If mtmr応答 IsNot Nothing Then mtmr応答.Dispose()
+        mtmr応答 = New Timer With {.Interval = 50}
+        Dim tmr = mtmr応答
+        AddHandler tmr.Tick,
+            Sub()
+                If queue.Count = 0 Then
+                    tmr.Stop()
+                    Return
+                End If
+                For Each frm As Form In Application.OpenForms.Cast(Of Form).ToList
+                    If frm.Visible AndAlso Not done.Contains(frm) AndAlso frm.GetType.Name = queue.Peek.strType Then
+                        done.Add(frm)
+                        '答えの中で次のモーダルが開いてもタイマーが止まらないよう、後で走らせる
+                        Dim subAction = queue.Dequeue.subAction
+                        frm.BeginInvoke(Sub()
+                                            Application.DoEvents()
+                                            subAction(frm)
+                                        End Sub)
+                        Exit For
+                    End If
+                Next
+            End Sub
+        tmr.Start()
+    End Sub
+
+    'メッセージ ボックスの本文（Mono の MessageBoxForm）
+    Friend Function fncMsg(frm As Form) As String
+        Return frm.GetType.GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(frm)
+    End Function
+
+    'F キー帯から処理を起こす（キーを押した時と同じ道筋）
+    Friend Sub subFkey(frm As Form, intKey As Integer)
+        CType(fncCtl(frm, "CntFP"), cntFkeyPanel.cntFkeyPanel).cntFkey_Down_Chk(intKey)
+        Application.DoEvents()
+    End Sub
+
 End Module

@@ -146,6 +146,8 @@ Partial Public Class CustomerForm
 
     Private Const F終了 As Integer = 1
     Private Const F新規 As Integer = 2
+    Private Const F元号 As Integer = 5
+    Private Const F設定 As Integer = 11
 
     Private Sub CustomerForm_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         Dim lstTextBox As New List(Of TextBox)
@@ -160,14 +162,24 @@ Partial Public Class CustomerForm
         CntFP.mcntFPintF_FUNC(0) = True
         CntFP.mcntFPintF_FUNC(F終了) = True
         CntFP.mcntFPintF_FUNC(F新規) = True
+        CntFP.mcntFPintF_FUNC(F元号) = True
+        CntFP.mcntFPintF_FUNC(F設定) = True
         CntFP.mcntFPstrL_NAME(F終了) = "F1"
         CntFP.mcntFPstrL_NAME(F新規) = "F2"
+        CntFP.mcntFPstrL_NAME(F元号) = "F5"
+        CntFP.mcntFPstrL_NAME(F設定) = "F11"
         CntFP.mcntFPstrB_NAME(F終了) = "終了"
         CntFP.mcntFPstrB_NAME(F新規) = "新規"
+        CntFP.mcntFPstrB_NAME(F元号) = "元号"
+        CntFP.mcntFPstrB_NAME(F設定) = "設定"
         CntFP.mcntFPcolBColor(F終了) = Color.LightCoral
         CntFP.mcntFPcolBColor(F新規) = Color.LightGreen
+        CntFP.mcntFPcolBColor(F元号) = Color.WhiteSmoke
+        CntFP.mcntFPcolBColor(F設定) = Color.WhiteSmoke
         CntFP.mcntFPcolFColor(F終了) = Color.Black
         CntFP.mcntFPcolFColor(F新規) = Color.Black
+        CntFP.mcntFPcolFColor(F元号) = Color.Black
+        CntFP.mcntFPcolFColor(F設定) = Color.Black
         ReDim Fkey(24)
         For I As Integer = 1 To 24
             Fkey(I) = CntFP.mcntFPintF_FUNC(I)
@@ -230,7 +242,46 @@ Partial Public Class CustomerForm
                 mint処理区分 = 新規
                 mlbl処理区分.Text = "新規"
                 Call subSetDefault()
+                'ポイント換算
+                If gintPoint_ChgType = 1 Or gintPoint_ChgType = 2 Then
+                    Call subPoint換算()
+                End If
+            Case F元号
+                Call sub元号変換()
+            Case F設定
+                Using frm設定 As New FrmH1001BMT_設定
+                    frm設定.ShowDialog()
+                End Using
         End Select
+    End Sub
+
+    '生年月日を元号変換画面で和暦から入れる
+    Private Sub sub元号変換()
+        Using frm元号 As New Frm元号変換
+            frm元号.mintInYYYYMMDD = CInt(Val(Replace(txt生年月日.Text, "/", "")))
+            Using da As New Npgsql.NpgsqlDataAdapter("SELECT name AS ""NAME"", value1 AS ""VALUE1"", value2 AS ""VALUE2"" FROM gengo ORDER BY value1 DESC", gobjCommDB.mcnnMate)
+                da.Fill(frm元号.mdtbGENGO)
+            End Using
+            For Each dr As DataRow In frm元号.mdtbGENGO.Rows
+                frm元号.cboGengo.Items.Add(dr("NAME"))
+            Next
+            frm元号.ShowDialog()
+            If frm元号.mblnOutFlag Then
+                txt生年月日.Text = Format(frm元号.mintOutYYYYMMDD, "0000/00/00")
+            End If
+        End Using
+    End Sub
+
+    '新規顧客の旧ポイントを換算して最終ポイントへ入れる
+    Private Sub subPoint換算()
+        Using frmPoint As New FrmH1001BMT_POINT_Chg
+            frmPoint.mintOldPoint = CInt(Val(Replace(LastPointsTextBox.Text, ",", "")))
+            frmPoint.CustomerNo = Val(txt顧客コード.Text)
+            frmPoint.ShowDialog()
+            If frmPoint.mblnOutFlag Then
+                LastPointsTextBox.Text = Format(frmPoint.mintNewPoint, "###,##0")
+            End If
+        End Using
     End Sub
 
 #End Region
