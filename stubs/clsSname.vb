@@ -10,7 +10,6 @@ Public Class clsSname
         Public mlngSUB As Long
         Public mstrNAME As String
         Public mdecVALUE1 As Decimal
-        Public mdecVALUE2 As Decimal
     End Structure
 
     Public mudtSNAME() As udtSNAME
@@ -28,7 +27,7 @@ Public Class clsSname
 
     '見つかった時 True
     Public Function fncその他名_get() As Boolean
-        Using cmd As New Npgsql.NpgsqlCommand("SELECT name, value1, value2 FROM sname WHERE kaisya = @kaisya AND main = @main AND sub = @sub", mcnnMate)
+        Using cmd As New Npgsql.NpgsqlCommand("SELECT name, value1 FROM sname WHERE kaisya = @kaisya AND main = @main AND sub = @sub", mcnnMate)
             cmd.Parameters.AddWithValue("kaisya", mudtSNAME(0).mintKAISYA)
             cmd.Parameters.AddWithValue("main", mudtSNAME(0).mintMAIN)
             cmd.Parameters.AddWithValue("sub", mudtSNAME(0).mlngSUB)
@@ -36,7 +35,6 @@ Public Class clsSname
                 If Not dr.Read() Then Return False
                 mudtSNAME(0).mstrNAME = dr("name")
                 mudtSNAME(0).mdecVALUE1 = dr("value1")
-                mudtSNAME(0).mdecVALUE2 = dr("value2")
             End Using
         End Using
         Return True
