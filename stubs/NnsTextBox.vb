@@ -1,7 +1,7 @@
 '------------------------------------------------------------------------------
 ' 代替品（スタブ）: メーカー共通ライブラリの入力ボックス NnsTextBox の代わり。
 ' デザイナーが設定するプロパティと、プログラムが読む振る舞い（値の範囲・日付の検査、
-' Enter での移動、入った時の全選択）だけを持つ。
+' 離れる時の NnsFormat での表示、Enter での移動、入った時の全選択）だけを持つ。
 '------------------------------------------------------------------------------
 Namespace NnsTextBox
     Public Class NnsTextBox
@@ -54,9 +54,12 @@ Namespace NnsTextBox
             If NnsSelAll Then Me.SelectAll()
         End Sub
 
-        '離れる時に値を検査して NnsErrValue を立てる
+        '離れる時に数値を NnsFormat で表し（フォームの LostFocus より先）、値を検査して NnsErrValue を立てる
         Protected Overrides Sub OnLeave(e As EventArgs)
             Dim decValue As Decimal
+            If NnsFormat <> "" AndAlso Decimal.TryParse(Replace(Replace(Replace(Me.Text, "/", ""), ":", ""), ",", ""), decValue) Then
+                Me.Text = Format(decValue, NnsFormat)
+            End If
             Select Case NnsMode
                 Case USE_MODE.NUMBER, USE_MODE.半角数字, USE_MODE.数字のみ
                     NnsErrValue = Decimal.TryParse(Replace(Me.Text, ",", ""), decValue) AndAlso

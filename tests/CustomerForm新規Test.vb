@@ -84,8 +84,9 @@ Public Class CustomerForm新規Test
 
             gintPoint_ChgType = 0
             subFkey(frm, 2)
-            sub入力(frm, "tabメイン", "txt入会日", "2020/04/01", "txt有効日")
-            Assert.Equal("2022/04/01", fncCtl(frm, "txt有効日").Text)
+            sub入力(frm, "tabメイン", "txt入会日", "20250401", "txt有効日")
+            Assert.Equal("2025/04/01", fncCtl(frm, "txt入会日").Text)
+            Assert.Equal("2027/04/01", fncCtl(frm, "txt有効日").Text)
         Finally
             frm.Close()
         End Try
