@@ -33,14 +33,12 @@ Namespace cntFkeyPanel
             ReDim mcntFPcolFColor(24)
         End Sub
 
-        'page 1 は F1～F12、page 2 は 13～24 の設定を描く
+        'F1～F12 の設定を描く（呼び出しは page 1 だけ）
         Public Sub cntsubFP_Disp(ByVal page As Integer)
             Dim intW As Integer = Me.Width \ 12
-            For intI As Integer = 1 To 12
-                Dim intN As Integer = (page - 1) * 12 + intI
-                With mbtnKey(intI)
-                    .Tag = intN
-                    .SetBounds((intI - 1) * intW, 4, intW - 2, Me.Height - 8)
+            For intN As Integer = 1 To 12
+                With mbtnKey(intN)
+                    .SetBounds((intN - 1) * intW, 4, intW - 2, Me.Height - 8)
                     .Text = mcntFPstrL_NAME(intN) & vbCrLf & mcntFPstrB_NAME(intN)
                     .BackColor = If(mcntFPcolBColor(intN).IsEmpty, SystemColors.Control, mcntFPcolBColor(intN))
                     .ForeColor = If(mcntFPcolFColor(intN).IsEmpty, SystemColors.ControlText, mcntFPcolFColor(intN))
@@ -52,7 +50,7 @@ Namespace cntFkeyPanel
 
         'キー n が使える時だけ cntFkey_Down を起こす
         Public Sub cntFkey_Down_Chk(ByVal n As Integer)
-            If n >= 1 And n <= 24 AndAlso mcntFPintF_FUNC(n) Then
+            If mcntFPintF_FUNC(n) Then
                 RaiseEvent cntFkey_Down(n)
             End If
         End Sub

@@ -1,6 +1,6 @@
 '------------------------------------------------------------------------------
 ' 代替品（スタブ）: メーカー共通ライブラリのタイトル帯 cntHeadPanel の代わり。
-' mcntHP_NAME() に入れた名称を mcntHP_Disp で表示するだけ。
+' mcntHP_NAME(0) に入れた名称を mcntHP_Disp で表示するだけ。
 '------------------------------------------------------------------------------
 Namespace cntHaedPanel
     Public Class cntHeadPanel
@@ -24,7 +24,7 @@ Namespace cntHaedPanel
         End Sub
 
         Public Sub mcntHP_Disp()
-            mlblName.Text = Join(Array.FindAll(mcntHP_NAME, Function(s) Not String.IsNullOrEmpty(s)), vbCrLf)
+            mlblName.Text = mcntHP_NAME(0)
         End Sub
     End Class
 End Namespace

@@ -8,10 +8,19 @@ Public Class CustomerForm画面連携Test
     End Function
 
     <Fact>
-    Public Sub F11設定は正しいパスワードで開いたままF1で閉じる()
+    Public Sub F11設定は違うパスワードなら知らせて閉じ正しければ開いたままF1で閉じる()
         Dim frm = fnc顧客画面()
-        Dim blnOpen As Boolean
+        Dim strMsg As String = Nothing, blnOpen As Boolean
         Try
+            sub応答(fncパスワード("999"),
+                    ("MessageBoxForm", Sub(f)
+                                         strMsg = fncMsg(f)
+                                         f.DialogResult = DialogResult.OK
+                                     End Sub))
+            subFkey(frm, 11)
+            Assert.Equal("パスワードが違います。処理を終了します。", strMsg)
+            Assert.Empty(Application.OpenForms.OfType(Of FrmH1001BMT_設定))
+
             sub応答(fncパスワード("1234"),
                     ("FrmH1001BMT_設定", Sub(f)
                                            blnOpen = f.Visible
@@ -26,29 +35,15 @@ Public Class CustomerForm画面連携Test
     End Sub
 
     <Fact>
-    Public Sub F11設定は違うパスワードなら知らせて閉じる()
-        Dim frm = fnc顧客画面()
-        Dim strMsg As String = Nothing
-        Try
-            sub応答(fncパスワード("999"),
-                    ("MessageBoxForm", Sub(f)
-                                         strMsg = fncMsg(f)
-                                         f.DialogResult = DialogResult.OK
-                                     End Sub))
-            subFkey(frm, 11)
-            Assert.Equal("パスワードが違います。処理を終了します。", strMsg)
-            Assert.Empty(Application.OpenForms.OfType(Of FrmH1001BMT_設定))
-        Finally
-            frm.Close()
-        End Try
-    End Sub
-
-    <Fact>
-    Public Sub F5元号は生年月日を和暦で出し実行で書き戻す()
+    Public Sub F5元号は生年月日を和暦で出し実行で書き戻しキャンセルでは変えない()
         Dim frm = fnc顧客画面()
         Dim str元号 As String = Nothing, strYY As String = Nothing
         Try
             fncCtl(frm, "txt生年月日").Text = "1985/06/10"
+            sub応答(("Frm元号変換", Sub(f) CType(f, Frm元号変換).btnCancel.PerformClick()))
+            subFkey(frm, 5)
+            Assert.Equal("1985/06/10", fncCtl(frm, "txt生年月日").Text)
+
             sub応答(("Frm元号変換", Sub(f)
                                       str元号 = CType(f, Frm元号変換).cboGengo.Text
                                       strYY = fncCtl(f, "txtYY").Text
