@@ -8,6 +8,8 @@ Public Class CustomerFormStartTest
                 For Each strTag In {"mintPage", "mintLine", "mintPos1", "mintPos2"}
                     items(18).Element(strTag).Value = items(28).Element(strTag).Value
                 Next
+                '備考2（項目 82）をレベル 1 にして隠す
+                items(81).Element("mintLevel").Value = "1"
             End Sub)
         Try
             Assert.Equal("tab属性", fncCtl(frm, "txt加入店").Parent.Name)
@@ -20,6 +22,10 @@ Public Class CustomerFormStartTest
             'PID（レベル 1）は端末レベル 3・担当レベル 2 のどちらにも届かない
             Assert.True(frm.mbln有効(C_累積ポイント))
             Assert.False(frm.mbln有効(C_PID))
+            Assert.True(frm.mbln有効(C_親番号))
+            '隠した備考2が登録日のフラグを倒さない
+            Assert.False(frm.mbln有効(C_備考2))
+            Assert.True(gobjKmf.mbln有効(60))
             Assert.True(fncCtl(frm, "txt顧客名").Visible)
         Finally
             frm.Close()

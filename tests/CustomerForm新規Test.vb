@@ -13,6 +13,9 @@ Public Class CustomerForm新規Test
             Assert.Equal("田中 一郎", fncCtl(frm, "lbl担当者名").Text)
             Assert.Equal("通常売価", fncCtl(frm, "lbl売価区分名").Text)
             Assert.Equal("一般", fncCtl(frm, "lbl顧客区分名").Text)
+            '文字の初期値は空でもそのまま、数の初期値は前に空白を付けずに入る
+            Assert.Equal("", fncCtl(frm, "txt口座名義氏名").Text)
+            Assert.Equal("1", fncCtl(frm, "txtKFLG").Text)
             Assert.Equal("東地区", fncCtl(frm, "lbl地区名").Text)
             Dim dtm入会日 = Today
             Assert.Equal(Format(dtm入会日, "yyyy/MM/dd"), fncCtl(frm, "txt入会日").Text)

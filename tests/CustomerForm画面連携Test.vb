@@ -64,7 +64,7 @@ Public Class CustomerForm画面連携Test
     End Sub
 
     '新規の F2 の後のポイント換算画面に旧ポイントを入れ、確定か中止を押す
-    Private Function fnc換算(intType As Integer, strIn As String, blnKakutei As Boolean, ByRef strMsgs As List(Of String)) As String
+    Private Function fnc換算(intType As Integer, strIn As String, blnKakutei As Boolean, ByRef strMsgs As List(Of String), Optional strOut As String = Nothing) As String
         Dim frm = fnc顧客画面()
         Dim lstMsg As New List(Of String)
         gintPoint_ChgType = intType
@@ -75,6 +75,7 @@ Public Class CustomerForm画面連携Test
                                                   fncCtl(f, "txtIn").Text = strIn
                                                   fncCtl(f, "txtOut").Focus()
                                                   Application.DoEvents()
+                                                  If strOut IsNot Nothing Then fncCtl(f, "txtOut").Text = strOut
                                                   If blnKakutei Then
                                                       CType(f, FrmH1001BMT_POINT_Chg).btn確定.PerformClick()
                                                   Else
@@ -110,6 +111,13 @@ Public Class CustomerForm画面連携Test
         Dim lstMsg As List(Of String) = Nothing
         Assert.Equal("120", fnc換算(2, "120", True, lstMsg))
         Assert.Equal({"換算出来ません。旧＝新　とします。", "新規顧客さまに、120 ポイント付与いたします。"}, lstMsg.Select(Function(x) x.Split(vbCr)(0)))
+    End Sub
+
+    <Fact>
+    Public Sub ポイント換算は空の旧ポイントと新ポイントを0とする()
+        Dim lstMsg As List(Of String) = Nothing
+        Assert.Equal("0", fnc換算(2, "", True, lstMsg, ""))
+        Assert.StartsWith("新規顧客さまに、0 ポイント付与いたします。", lstMsg(0))
     End Sub
 
     <Fact>

@@ -392,10 +392,10 @@ Partial Class CustomerForm
         Me.txt紹介者.Name = "txt紹介者"
         Me.txt紹介者.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.全角英数漢字
         Me.txt紹介者.NnsDecimal = 0
-        Me.txt紹介者.NnsDefault = "#0"
+        Me.txt紹介者.NnsDefault = ""
         Me.txt紹介者.NnsErrValue = False
         Me.txt紹介者.NnsExitCheck = True
-        Me.txt紹介者.NnsFormat = ""
+        Me.txt紹介者.NnsFormat = "#0"
         Me.txt紹介者.NnsMaxByte = 14
         Me.txt紹介者.NnsMaxValue = New Decimal(New Integer() {276447231, 23283, 0, 0})
         Me.txt紹介者.NnsMinValue = New Decimal(New Integer() {0, 0, 0, 0})
@@ -613,7 +613,7 @@ Partial Class CustomerForm
         Me.txt最終ポイント時間.NnsDefault = ""
         Me.txt最終ポイント時間.NnsErrValue = False
         Me.txt最終ポイント時間.NnsExitCheck = True
-        Me.txt最終ポイント時間.NnsFormat = "00:00"
+        Me.txt最終ポイント時間.NnsFormat = "00:00:00"
         Me.txt最終ポイント時間.NnsMaxByte = 8
         Me.txt最終ポイント時間.NnsMaxValue = New Decimal(New Integer() {235959, 0, 0, 0})
         Me.txt最終ポイント時間.NnsMinValue = New Decimal(New Integer() {0, 0, 0, 0})

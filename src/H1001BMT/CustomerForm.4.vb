@@ -36,7 +36,7 @@ Partial Public Class CustomerForm
     '顧客マスター表示設定に基づいて表示設定を行う
     For i = 1 To mintMax_項目
       ' The ReDim above has no Preserve, so every gobjKmf flag starts False for indices 0 to
-      ' mintMax_項目. The fixed indices written below go up to 82, so mintMax_項目 must be at least
+      ' mintMax_項目. The fixed indices written below go up to 83, so mintMax_項目 must be at least
       ' that or the assignments throw IndexOutOfRangeException. An item with page 0 or level 0 is
       ' skipped entirely. Its controls keep their designer visibility and position, its gobjKmf
       ' flags stay False, and mbln有効(i) is not touched, so it keeps any earlier value. Such an
@@ -87,7 +87,7 @@ Partial Public Class CustomerForm
                   lbl顧客コード.Left = .mintPos1
                   txt顧客コード.Left = .mintPos2
 
-                  lbl顧客コード.TabIndex = .mintIndex
+                  txt顧客コード.TabIndex = .mintIndex
                   txt顧客コード.TabStop = CBool(.mintTabStop)
 
                   gobjKmf.mbln有効(3) = True
@@ -578,6 +578,7 @@ Partial Public Class CustomerForm
                   txt親番号.TabStop = CBool(.mintTabStop)
 
                   gobjKmf.mbln有効(15) = True
+                  mbln有効(i) = True
                   tabTemp.Controls.Add(lbl親番号)
                   tabTemp.Controls.Add(txt親番号)
                   tabTemp.Controls.Add(lbl親番号名)
@@ -2552,7 +2553,7 @@ Partial Public Class CustomerForm
             Case C_備考2
               lbl備考2.Visible = False
               txt備考2.Visible = False
-              gobjKmf.mbln有効(60) = False
+              gobjKmf.mbln有効(83) = False
               mbln有効(i) = False
               If .mintLevel > 0 Then
                 If .mintLevel >= gintIni端末Level Or _
@@ -2569,7 +2570,7 @@ Partial Public Class CustomerForm
                   txt備考2.TabIndex = .mintIndex
                   txt備考2.TabStop = CBool(.mintTabStop)
 
-                  gobjKmf.mbln有効(60) = True
+                  gobjKmf.mbln有効(83) = True
                   mbln有効(i) = True
                   tabTemp.Controls.Add(lbl備考2)
                   tabTemp.Controls.Add(txt備考2)

@@ -206,7 +206,7 @@ Partial Class CustomerForm
         Me.txt自由２.NnsMaxByte = 4
         Me.txt自由２.NnsMaxValue = New Decimal(New Integer() {9999, 0, 0, 0})
         Me.txt自由２.NnsMinValue = New Decimal(New Integer() {0, 0, 0, 0})
-        Me.txt自由２.NnsMode = CType(0, Short)
+        Me.txt自由２.NnsMode = CType(1, Short)
         Me.txt自由２.NnsMsg = "入力は 0-9999 です。"
         Me.txt自由２.NnsNextFocus = False
         Me.txt自由２.NnsOnlyChar = ""

@@ -47,9 +47,9 @@ Public Class FrmH1001BMT_POINT_Chg
 
         Select Case ModH1001BMT_Main.gintPoint_ChgType
             Case 1
-                Me.txtOut.Text = Format(CInt(Me.txtIn.Text), "0")
+                Me.txtOut.Text = Format(CInt(Val(Me.txtIn.Text)), "0")
             Case 2
-                Me.txtOut.Text = Format(Me.FncChg_Point(CInt(Me.txtIn.Text)), "0")
+                Me.txtOut.Text = Format(Me.FncChg_Point(CInt(Val(Me.txtIn.Text))), "0")
         End Select
     End Sub
 
@@ -110,7 +110,7 @@ Public Class FrmH1001BMT_POINT_Chg
     Private Sub btn確定_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn確定.Click
 
         ' Set before the prompt, so it holds txtOut's value even when the user answers No.
-        Me.mintNewPoint = CInt(Me.txtOut.Text)
+        Me.mintNewPoint = CInt(Val(Me.txtOut.Text))
 
         Dim ｼｮﾘｺﾒﾝﾄ As String
         Dim ｼｮﾘﾀｲﾄﾙ As String
@@ -141,14 +141,14 @@ Public Class FrmH1001BMT_POINT_Chg
 
     End Sub
 
-    Private Sub btn確定_MouseHover(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn確定.MouseHover
+    Private Sub btn確定_MouseEnter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn確定.MouseEnter
         Me.mblnChk = False
     End Sub
 
     Private Sub btn確定_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn確定.MouseLeave
         Me.mblnChk = True
     End Sub
-    Private Sub btn中止_MouseHover(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn中止.MouseHover
+    Private Sub btn中止_MouseEnter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn中止.MouseEnter
         Me.mblnChk = False
     End Sub
 
