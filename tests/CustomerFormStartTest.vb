@@ -71,7 +71,15 @@ Public Class CustomerFormStartTest
         glngIni担当者 = 20
         gintIni担当Level = 4
         gstrIniCSV_WRITE_PATHLast = "/tmp/csv"
+        '履歴コードを入れたまま閉じても、解放の後で名称を引きに行かない
+        Dim lstErr As New List(Of Exception)
+        Dim subErr As Threading.ThreadExceptionEventHandler = Sub(s, e) lstErr.Add(e.Exception)
+        fncCtl(frm, "txt履歴コード").Focus()
+        fncCtl(frm, "txt履歴コード").Text = "1001"
+        AddHandler Application.ThreadException, subErr
         frm.Close()
+        RemoveHandler Application.ThreadException, subErr
+        Assert.Empty(lstErr)
 
         Dim strXml = IO.File.ReadAllText(str設定)
         Assert.Contains("<Xml担当者>20</Xml担当者>", strXml)

@@ -30,6 +30,9 @@ Partial Public Class CustomerForm
     ''' </summary>
     ''' <remarks></remarks>
     Private Sub mFrmH1001BMT_FormClosed(sender As Object, e As System.Windows.Forms.FormClosedEventArgs)
+        '入力中のボックスからフォーカスを先に外す（解放の後で名称を引きに行かないよう、コードの確認は取り消す）
+        mblnChk_Cancel = True
+        Tab顧客.Focus()
         '------------------------------------
         'ADD 2009.09.11
         gobjCommDB.Xml初期設定.Xml担当者 = Format(glngIni担当者, "#0")
