@@ -40,7 +40,14 @@ Public Class CustomerForm画面連携Test
         Dim str元号 As String = Nothing, strYY As String = Nothing
         Try
             fncCtl(frm, "txt生年月日").Text = "1985/06/10"
-            sub応答(("Frm元号変換", Sub(f) CType(f, Frm元号変換).btnCancel.PerformClick()))
+            '年を空にして日を離れても落ちず、キャンセルで元のまま
+            sub応答(("Frm元号変換", Sub(f)
+                                      fncCtl(f, "txtYY").Focus()
+                                      fncCtl(f, "txtYY").Text = ""
+                                      fncCtl(f, "txtDD").Focus()
+                                      CType(f, Frm元号変換).btnCancel.Focus()
+                                      CType(f, Frm元号変換).btnCancel.PerformClick()
+                                  End Sub))
             subFkey(frm, 5)
             Assert.Equal("1985/06/10", fncCtl(frm, "txt生年月日").Text)
 

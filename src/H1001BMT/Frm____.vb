@@ -17,7 +17,7 @@ Public Class Frm元号変換
     End Sub
 
     Private Sub txtYYYYMMDD_LostFocus(sender As Object, e As EventArgs) Handles txtYYYYMMDD.LostFocus
-        Call Sub西暦_To_和暦(CInt(Replace(txtYYYYMMDD.Text, "/", "")))
+        Call Sub西暦_To_和暦(CInt(Val(Replace(txtYYYYMMDD.Text, "/", ""))))
     End Sub
 
 
@@ -89,9 +89,9 @@ Public Class Frm元号変換
         Dim dtRECORD As DataRow
 
         intYYYY = 0
-        intYY = CInt(Me.txtYY.Text)
-        intMM = CInt(Me.txtMM.Text)
-        intDD = CInt(Me.txtDD.Text)
+        intYY = CInt(Val(Me.txtYY.Text))
+        intMM = CInt(Val(Me.txtMM.Text))
+        intDD = CInt(Val(Me.txtDD.Text))
 
         dtRECORD = Me.mdtbGENGO.Rows(Me.cboGengo.SelectedIndex)
         ' This reverses the era year, e.g. 15 + 1989 - 1 = 2003.
@@ -118,7 +118,7 @@ Public Class Frm元号変換
 
 
     Private Sub btnOK_Click(sender As Object, e As EventArgs) Handles btnOK.Click
-        Me.mintOutYYYYMMDD = CInt(Replace(Me.txtYYYYMMDD.Text, "/", ""))
+        Me.mintOutYYYYMMDD = CInt(Val(Replace(Me.txtYYYYMMDD.Text, "/", "")))
         Me.mblnOutFlag = True
         Me.Close()
     End Sub
