@@ -34,6 +34,15 @@ Public Class CustomerForm画面連携Test
         End Try
     End Sub
 
+    '元号変換画面の年を変えて日を離れ、ボタンを押す
+    Private Sub sub年変更(f As Form, strYY As String, btn As Button)
+        fncCtl(f, "txtYY").Focus()
+        fncCtl(f, "txtYY").Text = strYY
+        fncCtl(f, "txtDD").Focus()
+        btn.Focus()
+        btn.PerformClick()
+    End Sub
+
     <Fact>
     Public Sub F5元号は生年月日を和暦で出し実行で書き戻しキャンセルでは変えない()
         Dim frm = fnc顧客画面()
@@ -41,25 +50,15 @@ Public Class CustomerForm画面連携Test
         Try
             fncCtl(frm, "txt生年月日").Text = "1985/06/10"
             '年を空にして日を離れても落ちず、キャンセルで元のまま
-            sub応答(("Frm元号変換", Sub(f)
-                                      fncCtl(f, "txtYY").Focus()
-                                      fncCtl(f, "txtYY").Text = ""
-                                      fncCtl(f, "txtDD").Focus()
-                                      CType(f, Frm元号変換).btnCancel.Focus()
-                                      CType(f, Frm元号変換).btnCancel.PerformClick()
-                                  End Sub))
+            sub応答(("Frm元号変換", Sub(f) sub年変更(f, "", CType(f, Frm元号変換).btnCancel)))
             subFkey(frm, 5)
             Assert.Equal("1985/06/10", fncCtl(frm, "txt生年月日").Text)
 
             sub応答(("Frm元号変換", Sub(f)
                                       str元号 = CType(f, Frm元号変換).cboGengo.Text
                                       strYY = fncCtl(f, "txtYY").Text
-                                      '昭和 62 年へ変えて日を離れる
-                                      fncCtl(f, "txtYY").Focus()
-                                      fncCtl(f, "txtYY").Text = "62"
-                                      fncCtl(f, "txtDD").Focus()
-                                      CType(f, Frm元号変換).btnOK.Focus()
-                                      CType(f, Frm元号変換).btnOK.PerformClick()
+                                      '昭和 62 年へ変えて日を離れ、実行
+                                      sub年変更(f, "62", CType(f, Frm元号変換).btnOK)
                                   End Sub))
             subFkey(frm, 5)
             Assert.Equal("昭和", str元号)
