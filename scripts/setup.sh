@@ -11,8 +11,13 @@ cmp -s "$(dirname "$0")/fonts.conf" /etc/fonts/local.conf || { cp "$(dirname "$0
 
 # PostgreSQL を起動し、利用者 h1001bmt とデータベース h1001bmt を作り、db/ を読み込む
 cd "$(dirname "$0")/.."
-pg_ctlcluster "$(ls /etc/postgresql | sort -n | tail -1)" main start 2>/dev/null || true
-until pg_isready -q -h localhost; do sleep 1; done
+# 動いていなければ、前回止まったときの錠を消してから起こす（錠の PID を別のプロセスが使っていると起動できない）
+if ! pg_isready -q -h localhost; then
+    rm -f /var/run/postgresql/.s.PGSQL.*.lock
+    pg_ctlcluster "$(ls /etc/postgresql | sort -n | tail -1)" main start 2>/dev/null || true
+fi
+for i in $(seq 60); do pg_isready -q -h localhost && break; sleep 1; done
+pg_isready -h localhost
 su postgres -c "psql -qtAc \"SELECT 1 FROM pg_roles WHERE rolname='h1001bmt'\"" | grep -q 1 ||
     su postgres -c "psql -qc \"CREATE ROLE h1001bmt LOGIN PASSWORD 'h1001bmt'\""
 su postgres -c "psql -qtAc \"SELECT 1 FROM pg_database WHERE datname='h1001bmt'\"" | grep -q 1 ||
