@@ -275,11 +275,11 @@ Partial Public Class CustomerForm
     '新規顧客の旧ポイントを換算して最終ポイントへ入れる
     Private Sub subPoint換算()
         Using frmPoint As New FrmH1001BMT_POINT_Chg
-            frmPoint.mintOldPoint = CInt(Val(Replace(LastPointsTextBox.Text, ",", "")))
+            frmPoint.mintOldPoint = CInt(Val(Replace(txt最終ﾎﾟｲﾝﾄ.Text, ",", "")))
             frmPoint.CustomerNo = Val(txt顧客コード.Text)
             frmPoint.ShowDialog()
             If frmPoint.mblnOutFlag Then
-                LastPointsTextBox.Text = Format(frmPoint.mintNewPoint, "###,##0")
+                txt最終ﾎﾟｲﾝﾄ.Text = Format(frmPoint.mintNewPoint, "###,##0")
             End If
         End Using
     End Sub

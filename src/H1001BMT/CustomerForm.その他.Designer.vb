@@ -674,67 +674,67 @@ Partial Class CustomerForm
         Me.txt顧客名その他.Tag = "52"
         Me.txt顧客名その他.Visible = False
         '
-        'LastPointsTextBox
+        'txt最終ﾎﾟｲﾝﾄ
         '
-        Me.LastPointsTextBox.AcceptsReturn = True
-        Me.LastPointsTextBox.Anchor = System.Windows.Forms.AnchorStyles.Right
-        Me.LastPointsTextBox.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.LastPointsTextBox.HideSelection = False
-        Me.LastPointsTextBox.ImeMode = System.Windows.Forms.ImeMode.Off
-        Me.LastPointsTextBox.Location = New System.Drawing.Point(190, 116)
-        Me.LastPointsTextBox.MaxLength = 11
-        Me.LastPointsTextBox.Name = "txt最終ﾎﾟｲﾝﾄ"
-        Me.LastPointsTextBox.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.全角英数漢字
-        Me.LastPointsTextBox.NnsDecimal = 0
-        Me.LastPointsTextBox.NnsDefault = ""
-        Me.LastPointsTextBox.NnsErrValue = False
-        Me.LastPointsTextBox.NnsExitCheck = True
-        Me.LastPointsTextBox.NnsFormat = "#,##0"
-        Me.LastPointsTextBox.NnsMaxByte = 11
-        Me.LastPointsTextBox.NnsMaxValue = New Decimal(New Integer() {999999999, 0, 0, 0})
-        Me.LastPointsTextBox.NnsMinValue = New Decimal(New Integer() {0, 0, 0, 0})
-        Me.LastPointsTextBox.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.半角数字
-        Me.LastPointsTextBox.NnsMsg = "入力は 0-999999999 です。"
-        Me.LastPointsTextBox.NnsNextFocus = False
-        Me.LastPointsTextBox.NnsOnlyChar = ""
-        Me.LastPointsTextBox.NnsSelAll = True
-        Me.LastPointsTextBox.Nnsﾏｲﾅｽ = False
-        Me.LastPointsTextBox.Size = New System.Drawing.Size(100, 22)
-        Me.LastPointsTextBox.TabIndex = 56
-        Me.LastPointsTextBox.Tag = "55"
-        Me.LastPointsTextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
-        Me.LastPointsTextBox.Visible = False
+        Me.txt最終ﾎﾟｲﾝﾄ.AcceptsReturn = True
+        Me.txt最終ﾎﾟｲﾝﾄ.Anchor = System.Windows.Forms.AnchorStyles.Right
+        Me.txt最終ﾎﾟｲﾝﾄ.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.txt最終ﾎﾟｲﾝﾄ.HideSelection = False
+        Me.txt最終ﾎﾟｲﾝﾄ.ImeMode = System.Windows.Forms.ImeMode.Off
+        Me.txt最終ﾎﾟｲﾝﾄ.Location = New System.Drawing.Point(190, 116)
+        Me.txt最終ﾎﾟｲﾝﾄ.MaxLength = 11
+        Me.txt最終ﾎﾟｲﾝﾄ.Name = "txt最終ﾎﾟｲﾝﾄ"
+        Me.txt最終ﾎﾟｲﾝﾄ.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.全角英数漢字
+        Me.txt最終ﾎﾟｲﾝﾄ.NnsDecimal = 0
+        Me.txt最終ﾎﾟｲﾝﾄ.NnsDefault = ""
+        Me.txt最終ﾎﾟｲﾝﾄ.NnsErrValue = False
+        Me.txt最終ﾎﾟｲﾝﾄ.NnsExitCheck = True
+        Me.txt最終ﾎﾟｲﾝﾄ.NnsFormat = "#,##0"
+        Me.txt最終ﾎﾟｲﾝﾄ.NnsMaxByte = 11
+        Me.txt最終ﾎﾟｲﾝﾄ.NnsMaxValue = New Decimal(New Integer() {999999999, 0, 0, 0})
+        Me.txt最終ﾎﾟｲﾝﾄ.NnsMinValue = New Decimal(New Integer() {0, 0, 0, 0})
+        Me.txt最終ﾎﾟｲﾝﾄ.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.半角数字
+        Me.txt最終ﾎﾟｲﾝﾄ.NnsMsg = "入力は 0-999999999 です。"
+        Me.txt最終ﾎﾟｲﾝﾄ.NnsNextFocus = False
+        Me.txt最終ﾎﾟｲﾝﾄ.NnsOnlyChar = ""
+        Me.txt最終ﾎﾟｲﾝﾄ.NnsSelAll = True
+        Me.txt最終ﾎﾟｲﾝﾄ.Nnsﾏｲﾅｽ = False
+        Me.txt最終ﾎﾟｲﾝﾄ.Size = New System.Drawing.Size(100, 22)
+        Me.txt最終ﾎﾟｲﾝﾄ.TabIndex = 56
+        Me.txt最終ﾎﾟｲﾝﾄ.Tag = "55"
+        Me.txt最終ﾎﾟｲﾝﾄ.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.txt最終ﾎﾟｲﾝﾄ.Visible = False
         '
-        'LastPointUpdateDateTextBox2
+        'txt最終ﾎﾟｲﾝﾄ更新日
         '
-        Me.LastPointUpdateDateTextBox2.AcceptsReturn = True
-        Me.LastPointUpdateDateTextBox2.Anchor = System.Windows.Forms.AnchorStyles.Right
-        Me.LastPointUpdateDateTextBox2.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.LastPointUpdateDateTextBox2.HideSelection = False
-        Me.LastPointUpdateDateTextBox2.ImeMode = System.Windows.Forms.ImeMode.Off
-        Me.LastPointUpdateDateTextBox2.Location = New System.Drawing.Point(190, 72)
-        Me.LastPointUpdateDateTextBox2.MaxLength = 10
-        Me.LastPointUpdateDateTextBox2.Name = "txt最終ﾎﾟｲﾝﾄ更新日"
-        Me.LastPointUpdateDateTextBox2.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.全角英数漢字
-        Me.LastPointUpdateDateTextBox2.NnsDecimal = 0
-        Me.LastPointUpdateDateTextBox2.NnsDefault = ""
-        Me.LastPointUpdateDateTextBox2.NnsErrValue = False
-        Me.LastPointUpdateDateTextBox2.NnsExitCheck = True
-        Me.LastPointUpdateDateTextBox2.NnsFormat = "0000/00/00"
-        Me.LastPointUpdateDateTextBox2.NnsMaxByte = 10
-        Me.LastPointUpdateDateTextBox2.NnsMaxValue = New Decimal(New Integer() {99999999, 0, 0, 0})
-        Me.LastPointUpdateDateTextBox2.NnsMinValue = New Decimal(New Integer() {0, 0, 0, 0})
-        Me.LastPointUpdateDateTextBox2.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.日付
-        Me.LastPointUpdateDateTextBox2.NnsMsg = "入力は日付です。"
-        Me.LastPointUpdateDateTextBox2.NnsNextFocus = False
-        Me.LastPointUpdateDateTextBox2.NnsOnlyChar = ""
-        Me.LastPointUpdateDateTextBox2.NnsSelAll = True
-        Me.LastPointUpdateDateTextBox2.Nnsﾏｲﾅｽ = False
-        Me.LastPointUpdateDateTextBox2.Size = New System.Drawing.Size(100, 22)
-        Me.LastPointUpdateDateTextBox2.TabIndex = 55
-        Me.LastPointUpdateDateTextBox2.Tag = "54"
-        Me.LastPointUpdateDateTextBox2.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
-        Me.LastPointUpdateDateTextBox2.Visible = False
+        Me.txt最終ﾎﾟｲﾝﾄ更新日.AcceptsReturn = True
+        Me.txt最終ﾎﾟｲﾝﾄ更新日.Anchor = System.Windows.Forms.AnchorStyles.Right
+        Me.txt最終ﾎﾟｲﾝﾄ更新日.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.txt最終ﾎﾟｲﾝﾄ更新日.HideSelection = False
+        Me.txt最終ﾎﾟｲﾝﾄ更新日.ImeMode = System.Windows.Forms.ImeMode.Off
+        Me.txt最終ﾎﾟｲﾝﾄ更新日.Location = New System.Drawing.Point(190, 72)
+        Me.txt最終ﾎﾟｲﾝﾄ更新日.MaxLength = 10
+        Me.txt最終ﾎﾟｲﾝﾄ更新日.Name = "txt最終ﾎﾟｲﾝﾄ更新日"
+        Me.txt最終ﾎﾟｲﾝﾄ更新日.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.全角英数漢字
+        Me.txt最終ﾎﾟｲﾝﾄ更新日.NnsDecimal = 0
+        Me.txt最終ﾎﾟｲﾝﾄ更新日.NnsDefault = ""
+        Me.txt最終ﾎﾟｲﾝﾄ更新日.NnsErrValue = False
+        Me.txt最終ﾎﾟｲﾝﾄ更新日.NnsExitCheck = True
+        Me.txt最終ﾎﾟｲﾝﾄ更新日.NnsFormat = "0000/00/00"
+        Me.txt最終ﾎﾟｲﾝﾄ更新日.NnsMaxByte = 10
+        Me.txt最終ﾎﾟｲﾝﾄ更新日.NnsMaxValue = New Decimal(New Integer() {99999999, 0, 0, 0})
+        Me.txt最終ﾎﾟｲﾝﾄ更新日.NnsMinValue = New Decimal(New Integer() {0, 0, 0, 0})
+        Me.txt最終ﾎﾟｲﾝﾄ更新日.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.日付
+        Me.txt最終ﾎﾟｲﾝﾄ更新日.NnsMsg = "入力は日付です。"
+        Me.txt最終ﾎﾟｲﾝﾄ更新日.NnsNextFocus = False
+        Me.txt最終ﾎﾟｲﾝﾄ更新日.NnsOnlyChar = ""
+        Me.txt最終ﾎﾟｲﾝﾄ更新日.NnsSelAll = True
+        Me.txt最終ﾎﾟｲﾝﾄ更新日.Nnsﾏｲﾅｽ = False
+        Me.txt最終ﾎﾟｲﾝﾄ更新日.Size = New System.Drawing.Size(100, 22)
+        Me.txt最終ﾎﾟｲﾝﾄ更新日.TabIndex = 55
+        Me.txt最終ﾎﾟｲﾝﾄ更新日.Tag = "54"
+        Me.txt最終ﾎﾟｲﾝﾄ更新日.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.txt最終ﾎﾟｲﾝﾄ更新日.Visible = False
         '
         'txt売価区分
         '
@@ -767,18 +767,18 @@ Partial Class CustomerForm
         Me.txt売価区分.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         Me.txt売価区分.Visible = False
         '
-        'LastPointsLabel
+        'lbl最終ﾎﾟｲﾝﾄ
         '
-        Me.LastPointsLabel.BackColor = System.Drawing.Color.Transparent
-        Me.LastPointsLabel.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.LastPointsLabel.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.LastPointsLabel.Location = New System.Drawing.Point(30, 116)
-        Me.LastPointsLabel.Name = "lbl最終ﾎﾟｲﾝﾄ"
-        Me.LastPointsLabel.Size = New System.Drawing.Size(160, 22)
-        Me.LastPointsLabel.TabIndex = 0
-        Me.LastPointsLabel.Text = "最終ﾎﾟｲﾝﾄ :"
-        Me.LastPointsLabel.TextAlign = System.Drawing.ContentAlignment.MiddleRight
-        Me.LastPointsLabel.Visible = False
+        Me.lbl最終ﾎﾟｲﾝﾄ.BackColor = System.Drawing.Color.Transparent
+        Me.lbl最終ﾎﾟｲﾝﾄ.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.lbl最終ﾎﾟｲﾝﾄ.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.lbl最終ﾎﾟｲﾝﾄ.Location = New System.Drawing.Point(30, 116)
+        Me.lbl最終ﾎﾟｲﾝﾄ.Name = "lbl最終ﾎﾟｲﾝﾄ"
+        Me.lbl最終ﾎﾟｲﾝﾄ.Size = New System.Drawing.Size(160, 22)
+        Me.lbl最終ﾎﾟｲﾝﾄ.TabIndex = 0
+        Me.lbl最終ﾎﾟｲﾝﾄ.Text = "最終ﾎﾟｲﾝﾄ :"
+        Me.lbl最終ﾎﾟｲﾝﾄ.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.lbl最終ﾎﾟｲﾝﾄ.Visible = False
         '
         'lbl最終ポイント更新日
         '

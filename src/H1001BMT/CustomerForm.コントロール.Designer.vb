@@ -11,7 +11,7 @@ Partial Class CustomerForm
     Private WithEvents txt顧客コード As NnsTextBox.NnsTextBox
     Friend WithEvents lbl顧客コード As System.Windows.Forms.Label
     Friend WithEvents lbl郵便番号 As System.Windows.Forms.Label
-    Friend WithEvents Address1Label2 As System.Windows.Forms.Label
+    Friend WithEvents lbl住所１ As System.Windows.Forms.Label
     Friend WithEvents lbl携帯番号 As System.Windows.Forms.Label
     Friend WithEvents lbl電話番号 As System.Windows.Forms.Label
     Friend WithEvents lblカナ名 As System.Windows.Forms.Label
@@ -19,31 +19,31 @@ Partial Class CustomerForm
     Friend WithEvents lbl履歴コード As System.Windows.Forms.Label
     Friend WithEvents lbl入会日 As System.Windows.Forms.Label
     Friend WithEvents lbl加入店 As System.Windows.Forms.Label
-    Private WithEvents Address1TextBox2 As NnsTextBox.NnsTextBox
+    Private WithEvents txt住所１ As NnsTextBox.NnsTextBox
     Private WithEvents txt郵便番号 As NnsTextBox.NnsTextBox
     Private WithEvents txt携帯番号 As NnsTextBox.NnsTextBox
     Private WithEvents txt電話番号 As NnsTextBox.NnsTextBox
     Private WithEvents txtカナ名 As NnsTextBox.NnsTextBox
     Private WithEvents txt顧客名 As NnsTextBox.NnsTextBox
     Private WithEvents txt履歴コード As NnsTextBox.NnsTextBox
-    Private WithEvents Address2TextBox2 As NnsTextBox.NnsTextBox
+    Private WithEvents txt住所２ As NnsTextBox.NnsTextBox
     Private WithEvents txt加入店 As NnsTextBox.NnsTextBox
     Private WithEvents txt入会日 As NnsTextBox.NnsTextBox
     Friend WithEvents lbl顧客名売掛 As System.Windows.Forms.Label
     Friend WithEvents tabその他 As System.Windows.Forms.TabPage
-    Friend WithEvents LastPointsLabel As System.Windows.Forms.Label
+    Friend WithEvents lbl最終ﾎﾟｲﾝﾄ As System.Windows.Forms.Label
     Friend WithEvents lbl最終ポイント更新日 As System.Windows.Forms.Label
     Friend WithEvents lbl売価区分 As System.Windows.Forms.Label
     Friend WithEvents lbl顧客名その他 As System.Windows.Forms.Label
     Private WithEvents txt売価区分 As NnsTextBox.NnsTextBox
-    Private WithEvents LastPointsTextBox As NnsTextBox.NnsTextBox
-    Private WithEvents LastPointUpdateDateTextBox2 As NnsTextBox.NnsTextBox
+    Private WithEvents txt最終ﾎﾟｲﾝﾄ As NnsTextBox.NnsTextBox
+    Private WithEvents txt最終ﾎﾟｲﾝﾄ更新日 As NnsTextBox.NnsTextBox
     Friend WithEvents lbl処理区分 As System.Windows.Forms.Label
     Private WithEvents txt顧客名売掛 As NnsTextBox.NnsTextBox
     Private WithEvents txt顧客名その他 As NnsTextBox.NnsTextBox
-    Friend WithEvents Address2Label2 As System.Windows.Forms.Label
-    Friend WithEvents Address3Label2 As System.Windows.Forms.Label
-    Private WithEvents Address3TextBox2 As NnsTextBox.NnsTextBox
+    Friend WithEvents lbl住所２ As System.Windows.Forms.Label
+    Friend WithEvents lbl住所３ As System.Windows.Forms.Label
+    Private WithEvents txt住所３ As NnsTextBox.NnsTextBox
     Friend WithEvents chk買上履歴集計 As System.Windows.Forms.CheckBox
     Friend WithEvents chkメール送付 As System.Windows.Forms.CheckBox
     Private WithEvents txt限度額 As NnsTextBox.NnsTextBox
@@ -70,11 +70,11 @@ Partial Class CustomerForm
     Friend WithEvents TitleLabel32 As System.Windows.Forms.Label
     Friend WithEvents lbl加入店名 As System.Windows.Forms.Label
     Friend WithEvents tab属性 As System.Windows.Forms.TabPage
-    Friend WithEvents FreeNameLabel5 As System.Windows.Forms.Label
-    Friend WithEvents FreeNameLabel4 As System.Windows.Forms.Label
-    Friend WithEvents FreeNameLabel3 As System.Windows.Forms.Label
-    Friend WithEvents FreeNameLabel2 As System.Windows.Forms.Label
-    Friend WithEvents FreeNameLabel1 As System.Windows.Forms.Label
+    Friend WithEvents lbl自由名５ As System.Windows.Forms.Label
+    Friend WithEvents lbl自由名４ As System.Windows.Forms.Label
+    Friend WithEvents lbl自由名３ As System.Windows.Forms.Label
+    Friend WithEvents lbl自由名２ As System.Windows.Forms.Label
+    Friend WithEvents lbl自由名１ As System.Windows.Forms.Label
     Friend WithEvents lbl地区名 As System.Windows.Forms.Label
     Friend WithEvents lbl結婚コメント As System.Windows.Forms.Label
     Private WithEvents FreeTextBox6 As NnsTextBox.NnsTextBox
@@ -84,15 +84,10 @@ Partial Class CustomerForm
     Private WithEvents FreeTextBox4 As NnsTextBox.NnsTextBox
     Friend WithEvents FreeLabel4 As System.Windows.Forms.Label
     Private WithEvents FreeTextBox3 As NnsTextBox.NnsTextBox
-    Friend WithEvents Free3Label As System.Windows.Forms.Label
-    Private WithEvents Free2TextBox As NnsTextBox.NnsTextBox
-    Friend WithEvents Free2Label As System.Windows.Forms.Label
     Private WithEvents txt顧客名属性 As NnsTextBox.NnsTextBox
-    Private WithEvents Free1TextBox As NnsTextBox.NnsTextBox
     Private WithEvents txtランク As NnsTextBox.NnsTextBox
     Private WithEvents txt地区 As NnsTextBox.NnsTextBox
     Private WithEvents txt結婚 As NnsTextBox.NnsTextBox
-    Friend WithEvents Free1Label As System.Windows.Forms.Label
     Friend WithEvents lblランク As System.Windows.Forms.Label
     Friend WithEvents lbl地区 As System.Windows.Forms.Label
     Friend WithEvents lbl結婚 As System.Windows.Forms.Label
@@ -123,7 +118,6 @@ Partial Class CustomerForm
     Friend WithEvents Label12 As System.Windows.Forms.Label
     Friend WithEvents Label13 As System.Windows.Forms.Label
     Friend WithEvents Label14 As System.Windows.Forms.Label
-    Friend WithEvents FreeName6Label As System.Windows.Forms.Label
     Friend WithEvents lbl売掛親名 As System.Windows.Forms.Label
     Private WithEvents txt職業 As NnsTextBox.NnsTextBox
     Friend WithEvents lbl職業 As System.Windows.Forms.Label
@@ -148,8 +142,6 @@ Partial Class CustomerForm
     Private WithEvents txt親番号 As NnsTextBox.NnsTextBox
     Friend WithEvents lbl紹介者 As System.Windows.Forms.Label
     Friend WithEvents lbl親番号 As System.Windows.Forms.Label
-    Private WithEvents EmailAddress1TextBox As NnsTextBox.NnsTextBox
-    Friend WithEvents EmailAddress1Label As System.Windows.Forms.Label
     Private WithEvents txtメールアドレス As NnsTextBox.NnsTextBox
     Friend WithEvents lblメールアドレス As System.Windows.Forms.Label
     Friend WithEvents lbl性別コメント As System.Windows.Forms.Label
@@ -158,19 +150,13 @@ Partial Class CustomerForm
     Friend WithEvents lbl性別 As System.Windows.Forms.Label
     Friend WithEvents lbl生年月日 As System.Windows.Forms.Label
     Friend WithEvents lblDMコメント As System.Windows.Forms.Label
-    Private WithEvents DirectMailTextBox As NnsTextBox.NnsTextBox
-    Friend WithEvents DirectMailLabel As System.Windows.Forms.Label
     Friend WithEvents lbl履歴名前 As System.Windows.Forms.Label
     Private WithEvents TxtPassword As NnsTextBox.NnsTextBox
     Friend WithEvents lblPassword As System.Windows.Forms.Label
     Private WithEvents TxtPID As NnsTextBox.NnsTextBox
     Friend WithEvents lblPID As System.Windows.Forms.Label
-    Private WithEvents CumulativePointTextBox As NnsTextBox.NnsTextBox
-    Friend WithEvents CumulativePointLabel As System.Windows.Forms.Label
     Private WithEvents txtNBRITU As NnsTextBox.NnsTextBox
     Friend WithEvents lblNBRITU As System.Windows.Forms.Label
-    Private WithEvents KflgTextBox As NnsTextBox.NnsTextBox
-    Friend WithEvents KflgLabel As System.Windows.Forms.Label
     Friend WithEvents lbl削除日 As System.Windows.Forms.Label
     Friend WithEvents lbl最終買上日 As System.Windows.Forms.Label
     Friend WithEvents lbl登録日 As System.Windows.Forms.Label

@@ -85,61 +85,61 @@ Namespace H1001BMT
             Me.chk買上履歴集計.UseVisualStyleBackColor = True
             Me.chk買上履歴集計.Visible = False
             '
-            'Address3Label2
+            'lbl住所３
             '
-            Me.Address3Label2.BackColor = System.Drawing.Color.Transparent
-            Me.Address3Label2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-            Me.Address3Label2.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-            Me.Address3Label2.Location = New System.Drawing.Point(10, 238)
-            Me.Address3Label2.Name = "lbl住所３"
-            Me.Address3Label2.Size = New System.Drawing.Size(160, 22)
-            Me.Address3Label2.TabIndex = 85
-            Me.Address3Label2.Text = "住所－３ :"
-            Me.Address3Label2.TextAlign = System.Drawing.ContentAlignment.MiddleRight
-            Me.Address3Label2.Visible = False
+            Me.lbl住所３.BackColor = System.Drawing.Color.Transparent
+            Me.lbl住所３.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+            Me.lbl住所３.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+            Me.lbl住所３.Location = New System.Drawing.Point(10, 238)
+            Me.lbl住所３.Name = "lbl住所３"
+            Me.lbl住所３.Size = New System.Drawing.Size(160, 22)
+            Me.lbl住所３.TabIndex = 85
+            Me.lbl住所３.Text = "住所－３ :"
+            Me.lbl住所３.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+            Me.lbl住所３.Visible = False
             '
-            'Address3TextBox2
+            'txt住所３
             '
-            Me.Address3TextBox2.AcceptsReturn = True
-            Me.Address3TextBox2.Anchor = System.Windows.Forms.AnchorStyles.Right
-            Me.Address3TextBox2.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-            Me.Address3TextBox2.HideSelection = False
-            Me.Address3TextBox2.ImeMode = System.Windows.Forms.ImeMode.Hiragana
-            Me.Address3TextBox2.Location = New System.Drawing.Point(168, 237)
-            Me.Address3TextBox2.MaxLength = 50
-            Me.Address3TextBox2.Name = "txt住所３"
-            Me.Address3TextBox2.NnsCharMode = CType(0, NnsTextBox.NnsTextBox.CHAR_MODE)
-            Me.Address3TextBox2.NnsDecimal = CShort(0)
-            Me.Address3TextBox2.NnsDefault = ""
-            Me.Address3TextBox2.NnsErrValue = False
-            Me.Address3TextBox2.NnsExitCheck = True
-            Me.Address3TextBox2.NnsFormat = ""
-            Me.Address3TextBox2.NnsMaxByte = 50
-            Me.Address3TextBox2.NnsMaxValue = New Decimal(New Integer() {2, 0, 0, 0})
-            Me.Address3TextBox2.NnsMinValue = New Decimal(New Integer() {0, 0, 0, 0})
-            Me.Address3TextBox2.NnsMode = CType(0, NnsTextBox.NnsTextBox.USE_MODE)
-            Me.Address3TextBox2.NnsMsg = "入力は 0,1,2 です。"
-            Me.Address3TextBox2.NnsNextFocus = False
-            Me.Address3TextBox2.NnsOnlyChar = ""
-            Me.Address3TextBox2.NnsSelAll = True
-            Me.Address3TextBox2.Nnsﾏｲﾅｽ = False
-            Me.Address3TextBox2.Size = New System.Drawing.Size(404, 22)
-            Me.Address3TextBox2.TabIndex = 84
-            Me.Address3TextBox2.Tag = "17"
-            Me.Address3TextBox2.Visible = False
+            Me.txt住所３.AcceptsReturn = True
+            Me.txt住所３.Anchor = System.Windows.Forms.AnchorStyles.Right
+            Me.txt住所３.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+            Me.txt住所３.HideSelection = False
+            Me.txt住所３.ImeMode = System.Windows.Forms.ImeMode.Hiragana
+            Me.txt住所３.Location = New System.Drawing.Point(168, 237)
+            Me.txt住所３.MaxLength = 50
+            Me.txt住所３.Name = "txt住所３"
+            Me.txt住所３.NnsCharMode = CType(0, NnsTextBox.NnsTextBox.CHAR_MODE)
+            Me.txt住所３.NnsDecimal = CShort(0)
+            Me.txt住所３.NnsDefault = ""
+            Me.txt住所３.NnsErrValue = False
+            Me.txt住所３.NnsExitCheck = True
+            Me.txt住所３.NnsFormat = ""
+            Me.txt住所３.NnsMaxByte = 50
+            Me.txt住所３.NnsMaxValue = New Decimal(New Integer() {2, 0, 0, 0})
+            Me.txt住所３.NnsMinValue = New Decimal(New Integer() {0, 0, 0, 0})
+            Me.txt住所３.NnsMode = CType(0, NnsTextBox.NnsTextBox.USE_MODE)
+            Me.txt住所３.NnsMsg = "入力は 0,1,2 です。"
+            Me.txt住所３.NnsNextFocus = False
+            Me.txt住所３.NnsOnlyChar = ""
+            Me.txt住所３.NnsSelAll = True
+            Me.txt住所３.Nnsﾏｲﾅｽ = False
+            Me.txt住所３.Size = New System.Drawing.Size(404, 22)
+            Me.txt住所３.TabIndex = 84
+            Me.txt住所３.Tag = "17"
+            Me.txt住所３.Visible = False
             '
-            'Address2Label2
+            'lbl住所２
             '
-            Me.Address2Label2.BackColor = System.Drawing.Color.Transparent
-            Me.Address2Label2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-            Me.Address2Label2.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-            Me.Address2Label2.Location = New System.Drawing.Point(10, 216)
-            Me.Address2Label2.Name = "lbl住所２"
-            Me.Address2Label2.Size = New System.Drawing.Size(160, 22)
-            Me.Address2Label2.TabIndex = 83
-            Me.Address2Label2.Text = "住所－２ :"
-            Me.Address2Label2.TextAlign = System.Drawing.ContentAlignment.MiddleRight
-            Me.Address2Label2.Visible = False
+            Me.lbl住所２.BackColor = System.Drawing.Color.Transparent
+            Me.lbl住所２.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+            Me.lbl住所２.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+            Me.lbl住所２.Location = New System.Drawing.Point(10, 216)
+            Me.lbl住所２.Name = "lbl住所２"
+            Me.lbl住所２.Size = New System.Drawing.Size(160, 22)
+            Me.lbl住所２.TabIndex = 83
+            Me.lbl住所２.Text = "住所－２ :"
+            Me.lbl住所２.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+            Me.lbl住所２.Visible = False
             '
             'txt入会日
             '
@@ -203,65 +203,65 @@ Namespace H1001BMT
             Me.txt加入店.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
             Me.txt加入店.Visible = False
             '
-            'Address2TextBox2
+            'txt住所２
             '
-            Me.Address2TextBox2.AcceptsReturn = True
-            Me.Address2TextBox2.Anchor = System.Windows.Forms.AnchorStyles.Right
-            Me.Address2TextBox2.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-            Me.Address2TextBox2.HideSelection = False
-            Me.Address2TextBox2.ImeMode = System.Windows.Forms.ImeMode.Hiragana
-            Me.Address2TextBox2.Location = New System.Drawing.Point(168, 215)
-            Me.Address2TextBox2.MaxLength = 50
-            Me.Address2TextBox2.Name = "txt住所２"
-            Me.Address2TextBox2.NnsCharMode = CType(0, NnsTextBox.NnsTextBox.CHAR_MODE)
-            Me.Address2TextBox2.NnsDecimal = CShort(0)
-            Me.Address2TextBox2.NnsDefault = ""
-            Me.Address2TextBox2.NnsErrValue = False
-            Me.Address2TextBox2.NnsExitCheck = True
-            Me.Address2TextBox2.NnsFormat = ""
-            Me.Address2TextBox2.NnsMaxByte = 50
-            Me.Address2TextBox2.NnsMaxValue = New Decimal(New Integer() {2, 0, 0, 0})
-            Me.Address2TextBox2.NnsMinValue = New Decimal(New Integer() {0, 0, 0, 0})
-            Me.Address2TextBox2.NnsMode = CType(0, NnsTextBox.NnsTextBox.USE_MODE)
-            Me.Address2TextBox2.NnsMsg = "入力は 0,1,2 です。"
-            Me.Address2TextBox2.NnsNextFocus = False
-            Me.Address2TextBox2.NnsOnlyChar = ""
-            Me.Address2TextBox2.NnsSelAll = True
-            Me.Address2TextBox2.Nnsﾏｲﾅｽ = False
-            Me.Address2TextBox2.Size = New System.Drawing.Size(404, 22)
-            Me.Address2TextBox2.TabIndex = 11
-            Me.Address2TextBox2.Tag = "16"
-            Me.Address2TextBox2.Visible = False
+            Me.txt住所２.AcceptsReturn = True
+            Me.txt住所２.Anchor = System.Windows.Forms.AnchorStyles.Right
+            Me.txt住所２.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+            Me.txt住所２.HideSelection = False
+            Me.txt住所２.ImeMode = System.Windows.Forms.ImeMode.Hiragana
+            Me.txt住所２.Location = New System.Drawing.Point(168, 215)
+            Me.txt住所２.MaxLength = 50
+            Me.txt住所２.Name = "txt住所２"
+            Me.txt住所２.NnsCharMode = CType(0, NnsTextBox.NnsTextBox.CHAR_MODE)
+            Me.txt住所２.NnsDecimal = CShort(0)
+            Me.txt住所２.NnsDefault = ""
+            Me.txt住所２.NnsErrValue = False
+            Me.txt住所２.NnsExitCheck = True
+            Me.txt住所２.NnsFormat = ""
+            Me.txt住所２.NnsMaxByte = 50
+            Me.txt住所２.NnsMaxValue = New Decimal(New Integer() {2, 0, 0, 0})
+            Me.txt住所２.NnsMinValue = New Decimal(New Integer() {0, 0, 0, 0})
+            Me.txt住所２.NnsMode = CType(0, NnsTextBox.NnsTextBox.USE_MODE)
+            Me.txt住所２.NnsMsg = "入力は 0,1,2 です。"
+            Me.txt住所２.NnsNextFocus = False
+            Me.txt住所２.NnsOnlyChar = ""
+            Me.txt住所２.NnsSelAll = True
+            Me.txt住所２.Nnsﾏｲﾅｽ = False
+            Me.txt住所２.Size = New System.Drawing.Size(404, 22)
+            Me.txt住所２.TabIndex = 11
+            Me.txt住所２.Tag = "16"
+            Me.txt住所２.Visible = False
             '
-            'Address1TextBox2
+            'txt住所１
             '
-            Me.Address1TextBox2.AcceptsReturn = True
-            Me.Address1TextBox2.Anchor = System.Windows.Forms.AnchorStyles.Right
-            Me.Address1TextBox2.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-            Me.Address1TextBox2.HideSelection = False
-            Me.Address1TextBox2.ImeMode = System.Windows.Forms.ImeMode.Hiragana
-            Me.Address1TextBox2.Location = New System.Drawing.Point(168, 193)
-            Me.Address1TextBox2.MaxLength = 50
-            Me.Address1TextBox2.Name = "txt住所１"
-            Me.Address1TextBox2.NnsCharMode = CType(0, NnsTextBox.NnsTextBox.CHAR_MODE)
-            Me.Address1TextBox2.NnsDecimal = CShort(0)
-            Me.Address1TextBox2.NnsDefault = ""
-            Me.Address1TextBox2.NnsErrValue = False
-            Me.Address1TextBox2.NnsExitCheck = True
-            Me.Address1TextBox2.NnsFormat = ""
-            Me.Address1TextBox2.NnsMaxByte = 50
-            Me.Address1TextBox2.NnsMaxValue = New Decimal(New Integer() {2, 0, 0, 0})
-            Me.Address1TextBox2.NnsMinValue = New Decimal(New Integer() {0, 0, 0, 0})
-            Me.Address1TextBox2.NnsMode = CType(0, NnsTextBox.NnsTextBox.USE_MODE)
-            Me.Address1TextBox2.NnsMsg = "入力は 0,1,2 です。"
-            Me.Address1TextBox2.NnsNextFocus = False
-            Me.Address1TextBox2.NnsOnlyChar = ""
-            Me.Address1TextBox2.NnsSelAll = True
-            Me.Address1TextBox2.Nnsﾏｲﾅｽ = False
-            Me.Address1TextBox2.Size = New System.Drawing.Size(404, 22)
-            Me.Address1TextBox2.TabIndex = 10
-            Me.Address1TextBox2.Tag = "15"
-            Me.Address1TextBox2.Visible = False
+            Me.txt住所１.AcceptsReturn = True
+            Me.txt住所１.Anchor = System.Windows.Forms.AnchorStyles.Right
+            Me.txt住所１.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+            Me.txt住所１.HideSelection = False
+            Me.txt住所１.ImeMode = System.Windows.Forms.ImeMode.Hiragana
+            Me.txt住所１.Location = New System.Drawing.Point(168, 193)
+            Me.txt住所１.MaxLength = 50
+            Me.txt住所１.Name = "txt住所１"
+            Me.txt住所１.NnsCharMode = CType(0, NnsTextBox.NnsTextBox.CHAR_MODE)
+            Me.txt住所１.NnsDecimal = CShort(0)
+            Me.txt住所１.NnsDefault = ""
+            Me.txt住所１.NnsErrValue = False
+            Me.txt住所１.NnsExitCheck = True
+            Me.txt住所１.NnsFormat = ""
+            Me.txt住所１.NnsMaxByte = 50
+            Me.txt住所１.NnsMaxValue = New Decimal(New Integer() {2, 0, 0, 0})
+            Me.txt住所１.NnsMinValue = New Decimal(New Integer() {0, 0, 0, 0})
+            Me.txt住所１.NnsMode = CType(0, NnsTextBox.NnsTextBox.USE_MODE)
+            Me.txt住所１.NnsMsg = "入力は 0,1,2 です。"
+            Me.txt住所１.NnsNextFocus = False
+            Me.txt住所１.NnsOnlyChar = ""
+            Me.txt住所１.NnsSelAll = True
+            Me.txt住所１.Nnsﾏｲﾅｽ = False
+            Me.txt住所１.Size = New System.Drawing.Size(404, 22)
+            Me.txt住所１.TabIndex = 10
+            Me.txt住所１.Tag = "15"
+            Me.txt住所１.Visible = False
             '
             'txt郵便番号
             '
@@ -514,18 +514,18 @@ Namespace H1001BMT
             Me.lbl郵便番号.TextAlign = System.Drawing.ContentAlignment.MiddleRight
             Me.lbl郵便番号.Visible = False
             '
-            'Address1Label2
+            'lbl住所１
             '
-            Me.Address1Label2.BackColor = System.Drawing.Color.Transparent
-            Me.Address1Label2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-            Me.Address1Label2.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-            Me.Address1Label2.Location = New System.Drawing.Point(10, 194)
-            Me.Address1Label2.Name = "lbl住所１"
-            Me.Address1Label2.Size = New System.Drawing.Size(160, 22)
-            Me.Address1Label2.TabIndex = 10
-            Me.Address1Label2.Text = "住所－１ :"
-            Me.Address1Label2.TextAlign = System.Drawing.ContentAlignment.MiddleRight
-            Me.Address1Label2.Visible = False
+            Me.lbl住所１.BackColor = System.Drawing.Color.Transparent
+            Me.lbl住所１.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+            Me.lbl住所１.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+            Me.lbl住所１.Location = New System.Drawing.Point(10, 194)
+            Me.lbl住所１.Name = "lbl住所１"
+            Me.lbl住所１.Size = New System.Drawing.Size(160, 22)
+            Me.lbl住所１.TabIndex = 10
+            Me.lbl住所１.Text = "住所－１ :"
+            Me.lbl住所１.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+            Me.lbl住所１.Visible = False
             '
             'lbl携帯番号
             '
@@ -614,11 +614,11 @@ Namespace H1001BMT
             Me.tab属性.Controls.Add(Me.txt職業)
             Me.tab属性.Controls.Add(Me.lbl職業)
             Me.tab属性.Controls.Add(Me.lbl自由名６)
-            Me.tab属性.Controls.Add(Me.FreeNameLabel5)
-            Me.tab属性.Controls.Add(Me.FreeNameLabel4)
-            Me.tab属性.Controls.Add(Me.FreeNameLabel3)
-            Me.tab属性.Controls.Add(Me.FreeNameLabel2)
-            Me.tab属性.Controls.Add(Me.FreeNameLabel1)
+            Me.tab属性.Controls.Add(Me.lbl自由名５)
+            Me.tab属性.Controls.Add(Me.lbl自由名４)
+            Me.tab属性.Controls.Add(Me.lbl自由名３)
+            Me.tab属性.Controls.Add(Me.lbl自由名２)
+            Me.tab属性.Controls.Add(Me.lbl自由名１)
             Me.tab属性.Controls.Add(Me.lbl地区名)
             Me.tab属性.Controls.Add(Me.lbl結婚コメント)
             Me.tab属性.Controls.Add(Me.FreeTextBox6)
@@ -762,70 +762,70 @@ Namespace H1001BMT
             Me.lbl自由名６.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
             Me.lbl自由名６.Visible = False
             '
-            'FreeNameLabel5
+            'lbl自由名５
             '
-            Me.FreeNameLabel5.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer))
-            Me.FreeNameLabel5.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-            Me.FreeNameLabel5.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-            Me.FreeNameLabel5.Location = New System.Drawing.Point(830, 140)
-            Me.FreeNameLabel5.Name = "lbl自由名５"
-            Me.FreeNameLabel5.Size = New System.Drawing.Size(144, 20)
-            Me.FreeNameLabel5.TabIndex = 97
-            Me.FreeNameLabel5.Text = "自由名５"
-            Me.FreeNameLabel5.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
-            Me.FreeNameLabel5.Visible = False
+            Me.lbl自由名５.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer))
+            Me.lbl自由名５.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+            Me.lbl自由名５.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+            Me.lbl自由名５.Location = New System.Drawing.Point(830, 140)
+            Me.lbl自由名５.Name = "lbl自由名５"
+            Me.lbl自由名５.Size = New System.Drawing.Size(144, 20)
+            Me.lbl自由名５.TabIndex = 97
+            Me.lbl自由名５.Text = "自由名５"
+            Me.lbl自由名５.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+            Me.lbl自由名５.Visible = False
             '
-            'FreeNameLabel4
+            'lbl自由名４
             '
-            Me.FreeNameLabel4.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer))
-            Me.FreeNameLabel4.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-            Me.FreeNameLabel4.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-            Me.FreeNameLabel4.Location = New System.Drawing.Point(830, 118)
-            Me.FreeNameLabel4.Name = "lbl自由名４"
-            Me.FreeNameLabel4.Size = New System.Drawing.Size(144, 20)
-            Me.FreeNameLabel4.TabIndex = 96
-            Me.FreeNameLabel4.Text = "自由名４"
-            Me.FreeNameLabel4.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
-            Me.FreeNameLabel4.Visible = False
+            Me.lbl自由名４.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer))
+            Me.lbl自由名４.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+            Me.lbl自由名４.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+            Me.lbl自由名４.Location = New System.Drawing.Point(830, 118)
+            Me.lbl自由名４.Name = "lbl自由名４"
+            Me.lbl自由名４.Size = New System.Drawing.Size(144, 20)
+            Me.lbl自由名４.TabIndex = 96
+            Me.lbl自由名４.Text = "自由名４"
+            Me.lbl自由名４.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+            Me.lbl自由名４.Visible = False
             '
-            'FreeNameLabel3
+            'lbl自由名３
             '
-            Me.FreeNameLabel3.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer))
-            Me.FreeNameLabel3.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-            Me.FreeNameLabel3.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-            Me.FreeNameLabel3.Location = New System.Drawing.Point(830, 96)
-            Me.FreeNameLabel3.Name = "lbl自由名３"
-            Me.FreeNameLabel3.Size = New System.Drawing.Size(144, 20)
-            Me.FreeNameLabel3.TabIndex = 95
-            Me.FreeNameLabel3.Text = "自由名３"
-            Me.FreeNameLabel3.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
-            Me.FreeNameLabel3.Visible = False
+            Me.lbl自由名３.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer))
+            Me.lbl自由名３.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+            Me.lbl自由名３.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+            Me.lbl自由名３.Location = New System.Drawing.Point(830, 96)
+            Me.lbl自由名３.Name = "lbl自由名３"
+            Me.lbl自由名３.Size = New System.Drawing.Size(144, 20)
+            Me.lbl自由名３.TabIndex = 95
+            Me.lbl自由名３.Text = "自由名３"
+            Me.lbl自由名３.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+            Me.lbl自由名３.Visible = False
             '
-            'FreeNameLabel2
+            'lbl自由名２
             '
-            Me.FreeNameLabel2.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer))
-            Me.FreeNameLabel2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-            Me.FreeNameLabel2.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-            Me.FreeNameLabel2.Location = New System.Drawing.Point(830, 74)
-            Me.FreeNameLabel2.Name = "lbl自由名２"
-            Me.FreeNameLabel2.Size = New System.Drawing.Size(144, 20)
-            Me.FreeNameLabel2.TabIndex = 94
-            Me.FreeNameLabel2.Text = "自由名２"
-            Me.FreeNameLabel2.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
-            Me.FreeNameLabel2.Visible = False
+            Me.lbl自由名２.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer))
+            Me.lbl自由名２.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+            Me.lbl自由名２.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+            Me.lbl自由名２.Location = New System.Drawing.Point(830, 74)
+            Me.lbl自由名２.Name = "lbl自由名２"
+            Me.lbl自由名２.Size = New System.Drawing.Size(144, 20)
+            Me.lbl自由名２.TabIndex = 94
+            Me.lbl自由名２.Text = "自由名２"
+            Me.lbl自由名２.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+            Me.lbl自由名２.Visible = False
             '
-            'FreeNameLabel1
+            'lbl自由名１
             '
-            Me.FreeNameLabel1.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer))
-            Me.FreeNameLabel1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-            Me.FreeNameLabel1.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-            Me.FreeNameLabel1.Location = New System.Drawing.Point(830, 50)
-            Me.FreeNameLabel1.Name = "lbl自由名１"
-            Me.FreeNameLabel1.Size = New System.Drawing.Size(144, 20)
-            Me.FreeNameLabel1.TabIndex = 93
-            Me.FreeNameLabel1.Text = "自由名１"
-            Me.FreeNameLabel1.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
-            Me.FreeNameLabel1.Visible = False
+            Me.lbl自由名１.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer))
+            Me.lbl自由名１.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+            Me.lbl自由名１.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+            Me.lbl自由名１.Location = New System.Drawing.Point(830, 50)
+            Me.lbl自由名１.Name = "lbl自由名１"
+            Me.lbl自由名１.Size = New System.Drawing.Size(144, 20)
+            Me.lbl自由名１.TabIndex = 93
+            Me.lbl自由名１.Text = "自由名１"
+            Me.lbl自由名１.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+            Me.lbl自由名１.Visible = False
             '
             'lbl地区名
             '

@@ -95,9 +95,9 @@ Partial Public Class CustomerForm
 		txtメールアドレス.Text = mudt項目Data(C_メール).mstrNewSet.Trim
 		txtメールアドレス１.Text = mudt項目Data(C_メール1).mstrNewSet.Trim
 		txt郵便番号.Text = mudt項目Data(C_郵便番号).mstrNewSet.Trim
-		Address1TextBox2.Text = mudt項目Data(C_住所1).mstrNewSet.Trim
-		Address2TextBox2.Text = mudt項目Data(C_住所2).mstrNewSet.Trim
-		Address3TextBox2.Text = mudt項目Data(C_住所3).mstrNewSet.Trim
+		txt住所１.Text = mudt項目Data(C_住所1).mstrNewSet.Trim
+		txt住所２.Text = mudt項目Data(C_住所2).mstrNewSet.Trim
+		txt住所３.Text = mudt項目Data(C_住所3).mstrNewSet.Trim
 		txt親番号.Text = Format(CLng(Val(mudt項目Data(C_親番号).mstrNewSet)), "#0")
 		lbl親番号名.Text = Me.fncGet顧客名(Val(mudt項目Data(C_親番号).mstrNewSet))
 		txt加入店.Text = gintIni店舗.ToString
@@ -128,15 +128,15 @@ Partial Public Class CustomerForm
 		Me.lbl地区名.Text = Me.fncGetSName(90, Val(mudt項目Data(C_地区).mstrNewSet))
 		txtランク.Text = Format(CDec(Val(mudt項目Data(C_ランク).mstrNewSet)), "#0")
 		txt自由１.Text = Format(CDec(Val(mudt項目Data(C_自由1).mstrNewSet)), "#0")
-		FreeNameLabel1.Text = Me.fncGetSName(91, Val(mudt項目Data(C_自由1).mstrNewSet))
+		lbl自由名１.Text = Me.fncGetSName(91, Val(mudt項目Data(C_自由1).mstrNewSet))
 		txt自由２.Text = Format(CDec(Val(mudt項目Data(C_自由2).mstrNewSet)), "#0")
-		FreeNameLabel2.Text = Me.fncGetSName(92, Val(mudt項目Data(C_自由2).mstrNewSet))
+		lbl自由名２.Text = Me.fncGetSName(92, Val(mudt項目Data(C_自由2).mstrNewSet))
 		FreeTextBox3.Text = Format(CDec(Val(mudt項目Data(C_自由3).mstrNewSet)), "#0")
-		FreeNameLabel3.Text = Me.fncGetSName(93, Val(mudt項目Data(C_自由3).mstrNewSet))
+		lbl自由名３.Text = Me.fncGetSName(93, Val(mudt項目Data(C_自由3).mstrNewSet))
 		FreeTextBox4.Text = Format(CDec(Val(mudt項目Data(C_自由4).mstrNewSet)), "#0")
-		FreeNameLabel4.Text = Me.fncGetSName(94, Val(mudt項目Data(C_自由4).mstrNewSet))
+		lbl自由名４.Text = Me.fncGetSName(94, Val(mudt項目Data(C_自由4).mstrNewSet))
 		FreeTextBox5.Text = Format(CDec(Val(mudt項目Data(C_自由5).mstrNewSet)), "#0")
-		FreeNameLabel5.Text = Me.fncGetSName(95, Val(mudt項目Data(C_自由5).mstrNewSet))
+		lbl自由名５.Text = Me.fncGetSName(95, Val(mudt項目Data(C_自由5).mstrNewSet))
 		FreeTextBox6.Text = Format(CDec(Val(mudt項目Data(C_自由6).mstrNewSet)), "#0")
 		lbl自由名６.Text = Me.fncGetSName(96, Val(mudt項目Data(C_自由6).mstrNewSet))
 		If Val(mudt項目Data(C_売掛).mstrNewSet) = 0 Then
@@ -162,8 +162,8 @@ Partial Public Class CustomerForm
 		txt売価区分.Text = Format(CInt(Val(mudt項目Data(C_売価区分).mstrNewSet)), "0")
 		lbl売価区分名.Text = fncGetSName(40, Val(mudt項目Data(C_売価区分).mstrNewSet))
 
-		LastPointUpdateDateTextBox2.Text = Format(CInt(Val(mudt項目Data(C_最終ポイント日).mstrNewSet)), "0000/00/00")
-		LastPointsTextBox.Text = Format(CInt(Val(mudt項目Data(C_最終ポイント).mstrNewSet)), "###,##0")
+		txt最終ﾎﾟｲﾝﾄ更新日.Text = Format(CInt(Val(mudt項目Data(C_最終ポイント日).mstrNewSet)), "0000/00/00")
+		txt最終ﾎﾟｲﾝﾄ.Text = Format(CInt(Val(mudt項目Data(C_最終ポイント).mstrNewSet)), "###,##0")
 		txt備考.Text = mudt項目Data(C_備考).mstrNewSet.Trim
 
 		Dim intYear As Integer                          '有効年数

@@ -466,88 +466,88 @@ Partial Public Class CustomerForm
                 End If
               End If
             Case C_住所1
-              Address1Label2.Visible = False
-              Address1TextBox2.Visible = False
+              lbl住所１.Visible = False
+              txt住所１.Visible = False
               gobjKmf.mbln有効(12) = False
               mbln有効(i) = False
               If .mintLevel > 0 Then
                 If .mintLevel >= gintIni端末Level Or _
                 .mintLevel >= gintIni担当Level Then
-                  Address1Label2.Visible = True
-                  Address1TextBox2.Visible = True
+                  lbl住所１.Visible = True
+                  txt住所１.Visible = True
 
-                  Address1Label2.Text = .mstrName
-                  Address1Label2.Top = .mintLine
-                  Address1TextBox2.Top = .mintLine
+                  lbl住所１.Text = .mstrName
+                  lbl住所１.Top = .mintLine
+                  txt住所１.Top = .mintLine
 
-                  Address1Label2.Left = .mintPos1
-                  Address1TextBox2.Left = .mintPos2
+                  lbl住所１.Left = .mintPos1
+                  txt住所１.Left = .mintPos2
 
-                  Address1TextBox2.TabIndex = .mintIndex
-                  Address1TextBox2.TabStop = CBool(.mintTabStop)
+                  txt住所１.TabIndex = .mintIndex
+                  txt住所１.TabStop = CBool(.mintTabStop)
 
                   gobjKmf.mbln有効(12) = True
                   mbln有効(i) = True
-                  tabTemp.Controls.Add(Address1Label2)
-                  tabTemp.Controls.Add(Address1TextBox2)
+                  tabTemp.Controls.Add(lbl住所１)
+                  tabTemp.Controls.Add(txt住所１)
 
                 End If
               End If
             Case C_住所2
-              Address2Label2.Visible = False
-              Address2TextBox2.Visible = False
+              lbl住所２.Visible = False
+              txt住所２.Visible = False
               gobjKmf.mbln有効(13) = False
               mbln有効(i) = False
               If .mintLevel > 0 Then
                 If .mintLevel >= gintIni端末Level Or _
                 .mintLevel >= gintIni担当Level Then
 
-                  Address2Label2.Visible = True
-                  Address2TextBox2.Visible = True
+                  lbl住所２.Visible = True
+                  txt住所２.Visible = True
 
-                  Address2Label2.Text = .mstrName
-                  Address2Label2.Top = .mintLine
-                  Address2TextBox2.Top = .mintLine
+                  lbl住所２.Text = .mstrName
+                  lbl住所２.Top = .mintLine
+                  txt住所２.Top = .mintLine
 
-                  Address2Label2.Left = .mintPos1
-                  Address2TextBox2.Left = .mintPos2
+                  lbl住所２.Left = .mintPos1
+                  txt住所２.Left = .mintPos2
 
-                  Address2TextBox2.TabIndex = .mintIndex
-                  Address2TextBox2.TabStop = CBool(.mintTabStop)
+                  txt住所２.TabIndex = .mintIndex
+                  txt住所２.TabStop = CBool(.mintTabStop)
 
                   gobjKmf.mbln有効(13) = True
                   mbln有効(i) = True
-                  tabTemp.Controls.Add(Address2Label2)
-                  tabTemp.Controls.Add(Address2TextBox2)
+                  tabTemp.Controls.Add(lbl住所２)
+                  tabTemp.Controls.Add(txt住所２)
 
                 End If
               End If
             Case C_住所3
-              Address3Label2.Visible = False
-              Address3TextBox2.Visible = False
+              lbl住所３.Visible = False
+              txt住所３.Visible = False
               gobjKmf.mbln有効(14) = False
               mbln有効(i) = False
               If .mintLevel > 0 Then
                 If .mintLevel >= gintIni端末Level Or _
                 .mintLevel >= gintIni担当Level Then
 
-                  Address3Label2.Visible = True
-                  Address3TextBox2.Visible = True
+                  lbl住所３.Visible = True
+                  txt住所３.Visible = True
 
-                  Address3Label2.Text = .mstrName
-                  Address3Label2.Top = .mintLine
-                  Address3TextBox2.Top = .mintLine
+                  lbl住所３.Text = .mstrName
+                  lbl住所３.Top = .mintLine
+                  txt住所３.Top = .mintLine
 
-                  Address3Label2.Left = .mintPos1
-                  Address3TextBox2.Left = .mintPos2
+                  lbl住所３.Left = .mintPos1
+                  txt住所３.Left = .mintPos2
 
-                  Address3TextBox2.TabIndex = .mintIndex
-                  Address3TextBox2.TabStop = CBool(.mintTabStop)
+                  txt住所３.TabIndex = .mintIndex
+                  txt住所３.TabStop = CBool(.mintTabStop)
 
                   gobjKmf.mbln有効(14) = True
                   mbln有効(i) = True
-                  tabTemp.Controls.Add(Address3Label2)
-                  tabTemp.Controls.Add(Address3TextBox2)
+                  tabTemp.Controls.Add(lbl住所３)
+                  tabTemp.Controls.Add(txt住所３)
                 End If
               End If
             Case C_親番号
@@ -1024,7 +1024,7 @@ Partial Public Class CustomerForm
             Case C_自由1
               lbl自由１.Visible = False
               txt自由１.Visible = False
-              FreeNameLabel1.Visible = False
+              lbl自由名１.Visible = False
               gobjKmf.mbln有効(26) = False
               mbln有効(i) = False
               If .mintLevel > 0 Then
@@ -1033,7 +1033,7 @@ Partial Public Class CustomerForm
 
                   lbl自由１.Visible = True
                   txt自由１.Visible = True
-                  FreeNameLabel1.Visible = True
+                  lbl自由名１.Visible = True
 
                   ' When gintUseSname4KyakuKubnFlag is 1, the caption comes from gstrFreeLabel,
                   ' trimmed and followed by "*:"; for example " Size " becomes "Size*:". Free
@@ -1046,11 +1046,11 @@ Partial Public Class CustomerForm
                   End If
                   lbl自由１.Top = .mintLine
                   txt自由１.Top = .mintLine
-                  FreeNameLabel1.Top = .mintLine
+                  lbl自由名１.Top = .mintLine
 
                   lbl自由１.Left = .mintPos1
                   txt自由１.Left = .mintPos2
-                  FreeNameLabel1.Left = .mintPos3
+                  lbl自由名１.Left = .mintPos3
 
                   txt自由１.TabIndex = .mintIndex
                   txt自由１.TabStop = CBool(.mintTabStop)
@@ -1059,14 +1059,14 @@ Partial Public Class CustomerForm
                   mbln有効(i) = True
                   tabTemp.Controls.Add(lbl自由１)
                   tabTemp.Controls.Add(txt自由１)
-                  tabTemp.Controls.Add(FreeNameLabel1)
+                  tabTemp.Controls.Add(lbl自由名１)
 
                 End If
               End If
             Case C_自由2
               lbl自由２.Visible = False
               txt自由２.Visible = False
-              FreeNameLabel2.Visible = False
+              lbl自由名２.Visible = False
               gobjKmf.mbln有効(27) = False
               mbln有効(i) = False
               If .mintLevel > 0 Then
@@ -1075,7 +1075,7 @@ Partial Public Class CustomerForm
 
                   lbl自由２.Visible = True
                   txt自由２.Visible = True
-                  FreeNameLabel2.Visible = True
+                  lbl自由名２.Visible = True
 
                   ' Same caption rule as free item 1, reading gstrFreeLabel(1).
                   If gintUseSname4KyakuKubnFlag = 1 Then
@@ -1085,11 +1085,11 @@ Partial Public Class CustomerForm
                   End If
                   lbl自由２.Top = .mintLine
                   txt自由２.Top = .mintLine
-                  FreeNameLabel2.Top = .mintLine
+                  lbl自由名２.Top = .mintLine
 
                   lbl自由２.Left = .mintPos1
                   txt自由２.Left = .mintPos2
-                  FreeNameLabel2.Left = .mintPos3
+                  lbl自由名２.Left = .mintPos3
 
                   txt自由２.TabIndex = .mintIndex
                   txt自由２.TabStop = CBool(.mintTabStop)
@@ -1098,14 +1098,14 @@ Partial Public Class CustomerForm
                   mbln有効(i) = True
                   tabTemp.Controls.Add(lbl自由２)
                   tabTemp.Controls.Add(txt自由２)
-                  tabTemp.Controls.Add(FreeNameLabel2)
+                  tabTemp.Controls.Add(lbl自由名２)
 
                 End If
               End If
             Case C_自由3
               lbl自由３.Visible = False
               FreeTextBox3.Visible = False
-              FreeNameLabel3.Visible = False
+              lbl自由名３.Visible = False
               gobjKmf.mbln有効(28) = False
               mbln有効(i) = False
               If .mintLevel > 0 Then
@@ -1114,7 +1114,7 @@ Partial Public Class CustomerForm
 
                   lbl自由３.Visible = True
                   FreeTextBox3.Visible = True
-                  FreeNameLabel3.Visible = True
+                  lbl自由名３.Visible = True
 
                   ' Same caption rule as free item 1, reading gstrFreeLabel(2).
                   If gintUseSname4KyakuKubnFlag = 1 Then
@@ -1124,11 +1124,11 @@ Partial Public Class CustomerForm
                   End If
                   lbl自由３.Top = .mintLine
                   FreeTextBox3.Top = .mintLine
-                  FreeNameLabel3.Top = .mintLine
+                  lbl自由名３.Top = .mintLine
 
                   lbl自由３.Left = .mintPos1
                   FreeTextBox3.Left = .mintPos2
-                  FreeNameLabel3.Left = .mintPos3
+                  lbl自由名３.Left = .mintPos3
 
                   FreeTextBox3.TabIndex = .mintIndex
                   FreeTextBox3.TabStop = CBool(.mintTabStop)
@@ -1137,14 +1137,14 @@ Partial Public Class CustomerForm
                   mbln有効(i) = True
                   tabTemp.Controls.Add(lbl自由３)
                   tabTemp.Controls.Add(FreeTextBox3)
-                  tabTemp.Controls.Add(FreeNameLabel3)
+                  tabTemp.Controls.Add(lbl自由名３)
 
                 End If
               End If
             Case C_自由4
               FreeLabel4.Visible = False
               FreeTextBox4.Visible = False
-              FreeNameLabel4.Visible = False
+              lbl自由名４.Visible = False
               gobjKmf.mbln有効(29) = False
               mbln有効(i) = False
               If .mintLevel > 0 Then
@@ -1153,7 +1153,7 @@ Partial Public Class CustomerForm
 
                   FreeLabel4.Visible = True
                   FreeTextBox4.Visible = True
-                  FreeNameLabel4.Visible = True
+                  lbl自由名４.Visible = True
 
                   ' Same caption rule as free item 1, reading gstrFreeLabel(3).
                   If gintUseSname4KyakuKubnFlag = 1 Then
@@ -1163,11 +1163,11 @@ Partial Public Class CustomerForm
                   End If
                   FreeLabel4.Top = .mintLine
                   FreeTextBox4.Top = .mintLine
-                  FreeNameLabel4.Top = .mintLine
+                  lbl自由名４.Top = .mintLine
 
                   FreeLabel4.Left = .mintPos1
                   FreeTextBox4.Left = .mintPos2
-                  FreeNameLabel4.Left = .mintPos3
+                  lbl自由名４.Left = .mintPos3
 
                   FreeTextBox4.TabIndex = .mintIndex
                   FreeTextBox4.TabStop = CBool(.mintTabStop)
@@ -1176,14 +1176,14 @@ Partial Public Class CustomerForm
                   mbln有効(i) = True
                   tabTemp.Controls.Add(FreeLabel4)
                   tabTemp.Controls.Add(FreeTextBox4)
-                  tabTemp.Controls.Add(FreeNameLabel4)
+                  tabTemp.Controls.Add(lbl自由名４)
 
                 End If
               End If
             Case C_自由5
               FreeLabel5.Visible = False
               FreeTextBox5.Visible = False
-              FreeNameLabel5.Visible = False
+              lbl自由名５.Visible = False
               gobjKmf.mbln有効(30) = False
               mbln有効(i) = False
               If .mintLevel > 0 Then
@@ -1192,7 +1192,7 @@ Partial Public Class CustomerForm
 
                   FreeLabel5.Visible = True
                   FreeTextBox5.Visible = True
-                  FreeNameLabel5.Visible = True
+                  lbl自由名５.Visible = True
 
                   ' Same caption rule as free item 1, reading gstrFreeLabel(4).
                   If gintUseSname4KyakuKubnFlag = 1 Then
@@ -1202,11 +1202,11 @@ Partial Public Class CustomerForm
                   End If
                   FreeLabel5.Top = .mintLine
                   FreeTextBox5.Top = .mintLine
-                  FreeNameLabel5.Top = .mintLine
+                  lbl自由名５.Top = .mintLine
 
                   FreeLabel5.Left = .mintPos1
                   FreeTextBox5.Left = .mintPos2
-                  FreeNameLabel5.Left = .mintPos3
+                  lbl自由名５.Left = .mintPos3
 
                   FreeTextBox5.TabIndex = .mintIndex
                   FreeTextBox5.TabStop = CBool(.mintTabStop)
@@ -1216,7 +1216,7 @@ Partial Public Class CustomerForm
 
                   tabTemp.Controls.Add(FreeLabel5)
                   tabTemp.Controls.Add(FreeTextBox5)
-                  tabTemp.Controls.Add(FreeNameLabel5)
+                  tabTemp.Controls.Add(lbl自由名５)
 
                 End If
               End If
@@ -1704,7 +1704,7 @@ Partial Public Class CustomerForm
               End If
             Case C_最終ポイント日
               lbl最終ポイント更新日.Visible = False
-              LastPointUpdateDateTextBox2.Visible = False
+              txt最終ﾎﾟｲﾝﾄ更新日.Visible = False
               gobjKmf.mbln有効(49) = False
               mbln有効(i) = False
               If .mintLevel > 0 Then
@@ -1712,51 +1712,51 @@ Partial Public Class CustomerForm
                 .mintLevel >= gintIni担当Level Then
 
                   lbl最終ポイント更新日.Visible = True
-                  LastPointUpdateDateTextBox2.Visible = True
+                  txt最終ﾎﾟｲﾝﾄ更新日.Visible = True
 
-                  LastPointUpdateDateTextBox2.Visible = True
+                  txt最終ﾎﾟｲﾝﾄ更新日.Visible = True
                   lbl最終ポイント更新日.Text = .mstrName.Trim()
                   lbl最終ポイント更新日.Top = .mintLine
-                  LastPointUpdateDateTextBox2.Top = .mintLine
+                  txt最終ﾎﾟｲﾝﾄ更新日.Top = .mintLine
 
                   lbl最終ポイント更新日.Left = .mintPos1
-                  LastPointUpdateDateTextBox2.Left = .mintPos2
+                  txt最終ﾎﾟｲﾝﾄ更新日.Left = .mintPos2
 
-                  LastPointUpdateDateTextBox2.TabIndex = .mintIndex
-                  LastPointUpdateDateTextBox2.TabStop = CBool(.mintTabStop)
+                  txt最終ﾎﾟｲﾝﾄ更新日.TabIndex = .mintIndex
+                  txt最終ﾎﾟｲﾝﾄ更新日.TabStop = CBool(.mintTabStop)
 
                   gobjKmf.mbln有効(49) = True
                   mbln有効(i) = True
                   tabTemp.Controls.Add(lbl最終ポイント更新日)
-                  tabTemp.Controls.Add(LastPointUpdateDateTextBox2)
+                  tabTemp.Controls.Add(txt最終ﾎﾟｲﾝﾄ更新日)
 
                 End If
               End If
             Case C_最終ポイント
-              LastPointsLabel.Visible = False
-              LastPointsTextBox.Visible = False
+              lbl最終ﾎﾟｲﾝﾄ.Visible = False
+              txt最終ﾎﾟｲﾝﾄ.Visible = False
               gobjKmf.mbln有効(50) = False
               mbln有効(i) = False
               If .mintLevel > 0 Then
                 If .mintLevel >= gintIni端末Level Or _
                 .mintLevel >= gintIni担当Level Then
-                  LastPointsLabel.Visible = True
-                  LastPointsTextBox.Visible = True
+                  lbl最終ﾎﾟｲﾝﾄ.Visible = True
+                  txt最終ﾎﾟｲﾝﾄ.Visible = True
 
-                  LastPointsLabel.Text = .mstrName.Trim()
-                  LastPointsLabel.Top = .mintLine
-                  LastPointsTextBox.Top = .mintLine
+                  lbl最終ﾎﾟｲﾝﾄ.Text = .mstrName.Trim()
+                  lbl最終ﾎﾟｲﾝﾄ.Top = .mintLine
+                  txt最終ﾎﾟｲﾝﾄ.Top = .mintLine
 
-                  LastPointsLabel.Left = .mintPos1
-                  LastPointsTextBox.Left = .mintPos2
+                  lbl最終ﾎﾟｲﾝﾄ.Left = .mintPos1
+                  txt最終ﾎﾟｲﾝﾄ.Left = .mintPos2
 
-                  LastPointsTextBox.TabIndex = .mintIndex
-                  LastPointsTextBox.TabStop = CBool(.mintTabStop)
+                  txt最終ﾎﾟｲﾝﾄ.TabIndex = .mintIndex
+                  txt最終ﾎﾟｲﾝﾄ.TabStop = CBool(.mintTabStop)
 
                   gobjKmf.mbln有効(50) = True
                   mbln有効(i) = True
-                  tabTemp.Controls.Add(LastPointsLabel)
-                  tabTemp.Controls.Add(LastPointsTextBox)
+                  tabTemp.Controls.Add(lbl最終ﾎﾟｲﾝﾄ)
+                  tabTemp.Controls.Add(txt最終ﾎﾟｲﾝﾄ)
 
                 End If
               End If

@@ -6,12 +6,8 @@ Partial Public Class CustomerForm
     Private WithEvents txt支店コード As NnsTextBox.NnsTextBox
     Private WithEvents txt銀行コード As NnsTextBox.NnsTextBox
     Private WithEvents txt顧客名2 As NnsTextBox.NnsTextBox
-    Friend WithEvents KeiRenCommentLabel As System.Windows.Forms.Label
     Private WithEvents TxtKEI_REN As NnsTextBox.NnsTextBox
-    Friend WithEvents TelRenCommentLabel As System.Windows.Forms.Label
     Private WithEvents TxtTEL_REN As NnsTextBox.NnsTextBox
-    Friend WithEvents KeiRenLabel As System.Windows.Forms.Label
-    Friend WithEvents TelRenLabel As System.Windows.Forms.Label
     Private WithEvents txt消費計算 As NnsTextBox.NnsTextBox
     Private WithEvents lbl消費計算 As System.Windows.Forms.Label
     Private WithEvents txt消費区分 As NnsTextBox.NnsTextBox

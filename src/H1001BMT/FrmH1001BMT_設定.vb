@@ -12,7 +12,7 @@ Public Class FrmH1001BMT_設定
     Private Const F実行 As Integer = 12
 
 
-    Private Sub FrmMT1001_設定_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
+    Private Sub FrmH1001BMT_設定_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
 
         '---初期表示
         CntHP.mcntHP_Init()
@@ -49,7 +49,7 @@ Public Class FrmH1001BMT_設定
     End Sub
 
 #Region "フォームキー処理"
-    Private Sub FrmMT1001_設定_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
+    Private Sub FrmH1001BMT_設定_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
 
         ' Keys.F1 to Keys.F12 are 112 to 123, so subtracting 111 yields 1 to 12. F12 gives 12,
         ' matching F実行.
@@ -59,7 +59,7 @@ Public Class FrmH1001BMT_設定
 
     End Sub
 
-    Private Sub FrmMT1001_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyUp
+    Private Sub FrmH1001BMT_設定_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyUp
 
     End Sub
 
