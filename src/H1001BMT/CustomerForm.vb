@@ -229,8 +229,8 @@ Partial Public Class CustomerForm
 
     Private Sub CustomerForm_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         'F1～F12
-        If e.KeyCode >= 112 And e.KeyCode <= 123 Then
-            CntFP.cntFkey_Down_Chk(e.KeyCode - 111)
+        If e.KeyCode >= Keys.F1 And e.KeyCode <= Keys.F12 Then
+            CntFP.cntFkey_Down_Chk(e.KeyCode - Keys.F1 + 1)
         End If
     End Sub
 

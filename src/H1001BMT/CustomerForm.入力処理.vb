@@ -171,7 +171,7 @@ Partial Public Class CustomerForm
 		Dim dtmArifinDate As Date                       '失効日（変換後）
 		intYear = 0
 		'新規の場合のみ設定
-		If mint処理区分 = 1 Then
+		If mint処理区分 = 新規 Then
 			' This runs after the join date has been set from the system date, so a new record
 			' starts with an expiry date. It must stay in step with txt入会日_LostFocus.
 			If Date.TryParse(Me.txt入会日.Text, dtmDate) Then
@@ -225,7 +225,7 @@ Partial Public Class CustomerForm
 
 		intYear = 0
 		'新規の場合のみ設定
-		If mint処理区分 = 1 Then
+		If mint処理区分 = 新規 Then
 			'入会日
 			If Date.TryParse(Me.txt入会日.Text, dtmDate) Then
 				dtmDate = CDate(Me.txt入会日.Text)      '入会日（TextBox）
@@ -276,7 +276,7 @@ Partial Public Class CustomerForm
 		intIndex = CInt(CType(sender, System.Windows.Forms.TextBox).Tag)
 		If mudt項目Data(intIndex).mintTabStop = 0 Then
 			' Item 5 always takes focus, even when it is marked as not a tab stop.
-			If intIndex = 5 Then
+			If intIndex = C_削除日 Then
 				mblnEnd = False
 				lblMemo1.Text = mudt項目Data(intIndex).mstrMemo1
 			Else

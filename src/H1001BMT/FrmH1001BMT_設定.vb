@@ -51,10 +51,8 @@ Public Class FrmH1001BMT_設定
 #Region "フォームキー処理"
     Private Sub FrmH1001BMT_設定_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
 
-        ' Keys.F1 to Keys.F12 are 112 to 123, so subtracting 111 yields 1 to 12. F12 gives 12,
-        ' matching F実行.
-        If e.KeyCode >= 112 And e.KeyCode <= 123 Then
-            CntFP.cntFkey_Down_Chk(e.KeyCode - 111)
+        If e.KeyCode >= Keys.F1 And e.KeyCode <= Keys.F12 Then
+            CntFP.cntFkey_Down_Chk(e.KeyCode - Keys.F1 + 1)
         End If
 
     End Sub
