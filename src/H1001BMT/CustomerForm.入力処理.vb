@@ -175,7 +175,6 @@ Partial Public Class CustomerForm
 			' This runs after the join date has been set from the system date, so a new record
 			' starts with an expiry date. It must stay in step with txt入会日_LostFocus.
 			If Date.TryParse(Me.txt入会日.Text, dtmDate) Then
-				dtmDate = Me.txt入会日.Text
 				With gobjSname
 					Call .subその他名_Clear_All()
 					.mudtSNAME(0).mintKAISYA = gintIni会社
@@ -228,7 +227,6 @@ Partial Public Class CustomerForm
 		If mint処理区分 = 新規 Then
 			'入会日
 			If Date.TryParse(Me.txt入会日.Text, dtmDate) Then
-				dtmDate = CDate(Me.txt入会日.Text)      '入会日（TextBox）
 				'有効年数
 				With gobjSname
 					Call .subその他名_Clear_All()
