@@ -49,11 +49,6 @@ Partial Public Class CustomerForm
 
     '処理区分
     Const フリー As Integer = 0
-    ''' <summary>
-    ''' These values are kept in mint処理区分 and must stay distinct from one another. フリー is 0, which
-    ''' is also the value mint処理区分 holds before anything is assigned. Constants declared without a
-    ''' modifier inside a class are Private.
-    ''' </summary>
     Const 新規 As Integer = 1
     Const 変更 As Integer = 2
     Const 削除 As Integer = 3
@@ -66,38 +61,18 @@ Partial Public Class CustomerForm
 
 #Region "モジュール内部変数定義"
 
-    ''' <summary>
-    ''' This holds one of the 処理区分 constants above. Because an Integer field starts at 0, a new form
-    ''' begins in フリー until this is set.
-    ''' </summary>
     Private mint処理区分 As Integer
 
-    ''' <summary>
-    ''' This starts at 0. Nothing in these declarations ties it to the length of mudt項目Data or
-    ''' mbln有効, so code that loops up to it must size those arrays to match.
-    ''' </summary>
     Private mintMax_項目 As Integer
 
     '【項目Ｄａｔａ】
     Private mudt項目Data() As 項目
-    ''' <summary>
-    ''' This is Public, so code outside the form can read or replace it. Like mudt項目Data, it is
-    ''' Nothing until it is allocated.
-    ''' </summary>
     Public mbln有効() As Boolean
 
-    ''' <summary>
-    ''' Dim at class level declares a Private field, the same as the Private declarations around it.
-    ''' Both file names and the encoding are Nothing until assigned.
-    ''' </summary>
     Dim mstr画面定義_File As String   '画面定義ファイル
     Dim mstrXml画面定義_File As String
     Dim Shift_JIS As System.Text.Encoding
 
-    ''' <summary>
-    ''' This is Public, unlike the serializer below, which is private to the form. Both are Nothing
-    ''' until assigned.
-    ''' </summary>
     Public mXml画面定義 As XmlData
     Dim serializer As System.Xml.Serialization.XmlSerializer
 
@@ -109,9 +84,6 @@ Partial Public Class CustomerForm
     '   フォーム内部配列（TextBox, Keyのコントロールｸﾞﾙｰﾌﾟ）
     '------------------------------------------------------------
     Private cntTextBox() As TextBox
-    ''' <summary>
-    ''' This is Nothing until allocated.
-    ''' </summary>
     Private Fkey() As Boolean
     Private mblnChk_Cancel As Boolean   'CancelButtonがクリックされた時にTrue
 
@@ -119,22 +91,13 @@ Partial Public Class CustomerForm
     '   ErrOnフラグ
     '------------------------------------------------------------
     Private mblnERR_On As Boolean
-    ''' <summary>
-    ''' This starts False, as do the other Boolean flags in this region.
-    ''' </summary>
     Private mblnFButton_On As Boolean
 
     Private mblnEnd As Boolean      ' 再表示条件
 
-    ''' <summary>
-    ''' These two references are Nothing until assigned.
-    ''' </summary>
     Private mconCONTROL As Control
     Private mlbl処理区分 As Label
 
-    ''' <summary>
-    ''' Each of these four starts at 0 until set.
-    ''' </summary>
     Private mintLastFieldOfMain As Integer
     Private mintLastFieldOfAttr As Integer
     Private mintLastFieldOfKake As Integer

@@ -5,22 +5,13 @@ Namespace H1001BMT
 Partial Public Class CustomerForm
 	Inherits System.Windows.Forms.Form
 
-	''' <summary>
-	''' Shows the price class name for the entered code. An unknown code keeps focus in the box
-	''' until a registered code or zero is entered.
-	''' </summary>
 	Private Sub txt売価区分_LostFocus(sender As Object, e As EventArgs) Handles txt売価区分.LostFocus
 		Dim intCode As Integer
 		Dim strName As String
 
 		mblnERR_On = False
-		' The lookup is skipped while mblnChk_Cancel is set. subTextBox_GotFocus sets it when it
-		' skips a field that is not a tab stop. It is cleared again at the end, so it suppresses
-		' only one check.
 		If mblnChk_Cancel = False And txt売価区分.NnsErrValue = False Then
 
-			' Val returns 0 for blank or non-numeric text, so such input is treated as no code and
-			' only clears the name.
 			intCode = Val(Me.txt売価区分.Text)
 			If intCode = 0 Then
 				Me.lbl売価区分名.Text = Nothing
@@ -30,8 +21,6 @@ Partial Public Class CustomerForm
 					Me.lbl売価区分名.Text = "売価区分未登録"
 					mblnChk_Cancel = True
 					Me.txt売価区分.Focus()
-					' With mblnERR_On set, subTextBox_Leave exits at once and does not record the
-					' control or clear the selection.
 					mblnERR_On = True
 				Else
 					Me.lbl売価区分名.Text = strName
@@ -48,7 +37,6 @@ Partial Public Class CustomerForm
 		Dim strName As String
 
 		mblnERR_On = False
-		' Same check as the price class box, against name table 47 instead of 40.
 		If mblnChk_Cancel = False And txtKFLG.NnsErrValue = False Then
 
 			intCode = Val(Me.txtKFLG.Text)
@@ -70,15 +58,10 @@ Partial Public Class CustomerForm
 		mblnChk_Cancel = False
 	End Sub
 
-	''' <summary>
-	''' Fills every field of a new record from the configured defaults in mudt項目Data. Each code
-	''' field is paired with its looked-up name, so a default code never shows without its name.
-	''' </summary>
 	Private Sub subSetDefault()
 
 		'新規の場合はデフォルト値設定
 		txt登録日.Text = Format(gobjCommDB.mintSYSDATE, "0000/00/00")
-		' A zero default copies the customer code as the history code.
 		If Val(mudt項目Data(C_履歴).mstrNewSet) = 0 Then
 			txt履歴コード.Text = txt顧客コード.Text
 		Else
@@ -148,7 +131,6 @@ Partial Public Class CustomerForm
 		lbl売掛親名.Text = Me.fncGet顧客名(Val(mudt項目Data(C_売掛親コード).mstrNewSet))
 
 		txt得意先.Text = Format(CInt(Val(mudt項目Data(C_得意先).mstrNewSet)), "#0")
-		' For example, 1234567 shows as "1,234,567", and zero shows as "0".
 		txt限度額.Text = Format(CDec(Val(mudt項目Data(C_限度額).mstrNewSet)), "###,##0")
 		ClosingDayTextBox1.Text = Format(CInt(Val(mudt項目Data(C_締日1).mstrNewSet)), "#0")
 		SiteTextBox1.Text = Format(CInt(Val(mudt項目Data(C_サイト1).mstrNewSet)), "#0")
@@ -172,8 +154,6 @@ Partial Public Class CustomerForm
 		intYear = 0
 		'新規の場合のみ設定
 		If mint処理区分 = 新規 Then
-			' This runs after the join date has been set from the system date, so a new record
-			' starts with an expiry date. It must stay in step with txt入会日_LostFocus.
 			If Date.TryParse(Me.txt入会日.Text, dtmDate) Then
 				With gobjSname
 					Call .subその他名_Clear_All()
@@ -182,8 +162,6 @@ Partial Public Class CustomerForm
 					.mudtSNAME(0).mlngSUB = 1
 					'名称共通呼出
 					If .fncその他名_get() Then
-						' Decimal to Integer rounds a fractional year count. If the lookup fails,
-						' intYear stays 0 and the expiry date equals the join date.
 						intYear = .mudtSNAME(0).mdecVALUE1
 					End If
 				End With
@@ -246,7 +224,6 @@ Partial Public Class CustomerForm
 	End Sub
 
 	Private Sub txt履歴コード_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txt履歴コード.LostFocus
-		' An emptied box leaves the previous name on the label.
 		If Me.txt履歴コード.Text = Nothing Then
 			Exit Sub
 		End If
@@ -270,17 +247,13 @@ Partial Public Class CustomerForm
 		Dim intIndex As Integer
 
 
-		' Each hooked TextBox must carry its item index as a numeric Tag, otherwise CInt throws.
 		intIndex = CInt(CType(sender, System.Windows.Forms.TextBox).Tag)
 		If mudt項目Data(intIndex).mintTabStop = 0 Then
-			' Item 5 always takes focus, even when it is marked as not a tab stop.
 			If intIndex = C_削除日 Then
 				mblnEnd = False
 				lblMemo1.Text = mudt項目Data(intIndex).mstrMemo1
 			Else
 				mblnChk_Cancel = True
-				' Skips this field by moving focus forward, wrapping at the end. The cancel flag
-				' keeps the LostFocus code checks from running on the skip.
 				Me.SelectNextControl(Me.ActiveControl, True, True, True, True)
 			End If
 		Else

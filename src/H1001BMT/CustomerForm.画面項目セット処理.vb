@@ -4,28 +4,15 @@ Partial Public Class CustomerForm
 
 #Region " 画面項目セット処理 "
 
-  ''' <summary>
-  ''' Lays out every customer field from mudt項目Data(1 to mintMax_項目). For each field it decides
-  ''' visibility from the item, terminal and user levels. It positions the caption and input from
-  ''' the stored line and column values, moves the controls onto one of four tabs, records the
-  ''' in-use flags, and finally drops secondary tabs that got no fields. Each call recomputes this
-  ''' from scratch: the last-field counters are zeroed, gobjKmf.mbln有効 is reallocated, and every
-  ''' field hides its controls and clears its flags before it may show them again.
-  ''' </summary>
   Private Sub sub画面項目セット処理()
 
     Dim tabTemp As TabPage
     Dim i As Integer
 
-    ' This is the default target tab. The page Select below has no Case Else, so an item whose
-    ' mintPage is above 4 goes onto whatever tab the previous placed item used, or onto tabメイン if
-    ' none came before it.
     tabTemp = tabメイン
 
     '最終項目用変数の初期化
     mintLastFieldOfMain = 0
-    ' Zero is the "tab is empty" marker tested after the loop. Reset here so that a counter left
-    ' from an earlier call cannot keep a tab that now has no fields.
     mintLastFieldOfAttr = 0
     mintLastFieldOfKake = 0
     mintLastFieldOfEtc = 0
@@ -35,21 +22,11 @@ Partial Public Class CustomerForm
 
     '顧客マスター表示設定に基づいて表示設定を行う
     For i = 1 To mintMax_項目
-      ' The ReDim above has no Preserve, so every gobjKmf flag starts False for indices 0 to
-      ' mintMax_項目. The fixed indices written below go up to 83, so mintMax_項目 must be at least
-      ' that or the assignments throw IndexOutOfRangeException. An item with page 0 or level 0 is
-      ' skipped entirely. Its controls keep their designer visibility and position, its gobjKmf
-      ' flags stay False, and mbln有効(i) is not touched, so it keeps any earlier value. Such an
-      ' item also never counts toward keeping a tab.
       With mudt項目Data(i)
         '画面上になければいくら表示設定を行っても一覧表へ表示される事が無い。
         If .mintPage > 0 And .mintLevel > 0 Then
           '項目をタブに割りふる(主にリリース後の機能拡張用)
           Select Case .mintPage
-            ' The tab is chosen before the field switch so that every Controls.Add below targets
-            ' it. Adding a control to a tab's Controls collection takes it out of its previous
-            ' parent, so Top and Left then count from that tab's client area rather than from the
-            ' designer container.
             Case 1
               tabTemp = tabメイン
             Case 2
@@ -61,7 +38,6 @@ Partial Public Class CustomerForm
           End Select
           '表示設定
           Select Case i
-            ' The company item only marks its own flag; no control is shown or placed for it.
             Case C_会社
               gobjKmf.mbln有効(i) = True
             Case C_顧客      '顧客コード
@@ -70,9 +46,6 @@ Partial Public Class CustomerForm
               gobjKmf.mbln有効(i) = False
               mbln有効(3) = False
               If .mintLevel > 0 Then
-                ' A field is shown when its item level reaches either the terminal level or the
-                ' user's level; one of the two is enough. Example: item level 3, terminal level 5
-                ' and user level 2 pass, because 3 >= 2.
                 If .mintLevel >= gintIni端末Level Or _
                  .mintLevel >= gintIni担当Level Then
                   gobjKmf.mbln有効(i) = False
@@ -98,8 +71,6 @@ Partial Public Class CustomerForm
               End If
             Case C_登録日
 
-              ' Hide first and clear both flags, so a field that fails the level test ends hidden
-              ' and unflagged even if an earlier call had shown it.
               lbl登録日.Visible = False
               txt登録日.Visible = False
               gobjKmf.mbln有効(60) = False
@@ -108,26 +79,16 @@ Partial Public Class CustomerForm
                 If .mintLevel >= gintIni端末Level Or _
                 .mintLevel >= gintIni担当Level Then
 
-                  ' This case does not move its controls onto tabTemp, so their Top and Left apply
-                  ' to whatever container already holds them. The same holds for the last-purchase
-                  ' date, deletion date, history code and customer name fields.
                   lbl登録日.Visible = True
                   txt登録日.Visible = True
 
-                  ' String.Trim() throws NullReferenceException when mstrName is Nothing, so every
-                  ' field using .Trim() needs a stored name.
                   lbl登録日.Text = .mstrName.Trim()
-                  ' The caption sits 22 pixels above the input instead of beside it, so mintLine
-                  ' is the input's row. Example: mintLine 100 puts the label at Top 78 and the box
-                  ' at 100.
                   lbl登録日.Top = .mintLine - 22
                   txt登録日.Top = .mintLine
 
                   lbl登録日.Left = .mintPos1
                   txt登録日.Left = .mintPos2
 
-                  ' CBool turns a mintTabStop of 0 into False and any other value into True. The
-                  ' same rule applies to every field below.
                   txt登録日.TabIndex = .mintIndex
                   txt登録日.TabStop = CBool(.mintTabStop)
 
@@ -149,8 +110,6 @@ Partial Public Class CustomerForm
                   txt最終買上日.Visible = True
 
                   lbl最終買上日.Text = .mstrName.Trim()
-                  ' Same stacked layout as the registration date: the caption is 22 pixels above
-                  ' the box.
                   lbl最終買上日.Top = .mintLine - 22
                   txt最終買上日.Top = .mintLine
 
@@ -178,8 +137,6 @@ Partial Public Class CustomerForm
                   txt削除日.Visible = True
 
                   lbl削除日.Text = .mstrName.Trim()
-                  ' Same stacked layout as the registration date: the caption is 22 pixels above
-                  ' the box.
                   lbl削除日.Top = .mintLine - 22
                   txt削除日.Top = .mintLine
 
@@ -196,8 +153,6 @@ Partial Public Class CustomerForm
               End If
             Case C_履歴
               lbl履歴コード.Visible = False
-              ' mblnChk_Cancel is set as soon as this item is enabled in the settings, before the
-              ' level test and whatever its result.
               mblnChk_Cancel = True
               txt履歴コード.Visible = False
               gobjKmf.mbln有効(2) = False
@@ -221,23 +176,17 @@ Partial Public Class CustomerForm
 
                   lbl履歴名前.Visible = True
                   lbl履歴名前.Top = .mintLine
-                  ' The history name label follows the code box at a fixed 123-pixel offset.
-                  ' Example: mintPos2 200 puts it at Left 323.
                   lbl履歴名前.Left = .mintPos2 + 123
 
                   gobjKmf.mbln有効(2) = True
                   mbln有効(i) = True
 
-                  ' The main tab's caption comes from this item's mstrMemo2, and only when the
-                  ' history field passes the level test. Otherwise the tab keeps its existing
-                  ' caption.
                   tabメイン.Text = .mstrMemo2
 
                 End If
               End If
             Case C_顧客名
               lbl顧客名.Visible = False
-              ' As with the history code, mblnChk_Cancel is set whatever the level test decides.
               mblnChk_Cancel = True
               txt顧客名.Visible = False
               gobjKmf.mbln有効(4) = False
@@ -264,7 +213,6 @@ Partial Public Class CustomerForm
               End If
             Case C_カナ
               lblカナ名.Visible = False
-              ' As with the history code, mblnChk_Cancel is set whatever the level test decides.
               mblnChk_Cancel = True
               txtカナ名.Visible = False
               gobjKmf.mbln有効(5) = False
@@ -287,8 +235,6 @@ Partial Public Class CustomerForm
 
                   gobjKmf.mbln有効(5) = True
                   mbln有効(i) = True
-                  ' From here on, most fields are moved onto tabTemp, so their coordinates count
-                  ' from the tab chosen by mintPage.
                   tabTemp.Controls.Add(lblカナ名)
                   tabTemp.Controls.Add(txtカナ名)
 
@@ -392,8 +338,6 @@ Partial Public Class CustomerForm
                   lblメールアドレス.Visible = True
                   txtメールアドレス.Visible = True
 
-                  ' No Text is assigned, so the mail caption keeps its existing text; only
-                  ' visibility and position follow the settings.
                   lblメールアドレス.Top = .mintLine
                   txtメールアドレス.Top = .mintLine
 
@@ -567,9 +511,6 @@ Partial Public Class CustomerForm
                   txt親番号.Top = .mintLine
                   lbl親番号名.Top = .mintLine
 
-                  ' Three-column layout: the caption goes at mintPos1, the code box at mintPos2
-                  ' and the looked-up name label at mintPos3. Several later fields use the same
-                  ' pattern with their own name or comment label.
                   lbl親番号.Left = .mintPos1
                   txt親番号.Left = .mintPos2
                   lbl親番号名.Left = .mintPos3
@@ -721,8 +662,6 @@ Partial Public Class CustomerForm
                 If .mintLevel >= gintIni端末Level Or _
                  .mintLevel >= gintIni担当Level Then
 
-                  ' A check box carries its own caption, so only mintLine and mintPos1 place it;
-                  ' mintPos2 and mintPos3 play no part.
                   chk買上履歴集計.Visible = True
 
                   chk買上履歴集計.Text = .mstrName.Trim()
@@ -797,8 +736,6 @@ Partial Public Class CustomerForm
                 End If
               End If
 
-            ' This item sets no gobjKmf flag, TabIndex or TabStop. It shows a name field and,
-            ' through mstrMemo2, sets the caption of the tab it lands on.
             Case C_顧客名属性
               lbl顧客名属性.Visible = False
               txt顧客名属性.Visible = False
@@ -820,8 +757,6 @@ Partial Public Class CustomerForm
                   mbln有効(i) = True
                   tabTemp.Controls.Add(lbl顧客名属性)
                   tabTemp.Controls.Add(txt顧客名属性)
-                  ' The caption goes to tabTemp, so it renames whichever tab mintPage selected for
-                  ' this item, and only when the item passes the level test.
                   tabTemp.Text = .mstrMemo2
 
                 End If
@@ -1035,10 +970,6 @@ Partial Public Class CustomerForm
                   txt自由１.Visible = True
                   lbl自由名１.Visible = True
 
-                  ' When gintUseSname4KyakuKubnFlag is 1, the caption comes from gstrFreeLabel,
-                  ' trimmed and followed by "*:"; for example " Size " becomes "Size*:". Free
-                  ' items 1 to 6 read entries 0 to 5, so gstrFreeLabel needs at least six entries
-                  ' in that mode. Any other flag value uses the stored item name.
                   If gintUseSname4KyakuKubnFlag = 1 Then
                     lbl自由１.Text = String.Format("{0}*:", gstrFreeLabel(0).Trim())
                   Else
@@ -1077,7 +1008,6 @@ Partial Public Class CustomerForm
                   txt自由２.Visible = True
                   lbl自由名２.Visible = True
 
-                  ' Same caption rule as free item 1, reading gstrFreeLabel(1).
                   If gintUseSname4KyakuKubnFlag = 1 Then
                     lbl自由２.Text = String.Format("{0}*:", gstrFreeLabel(1).Trim())
                   Else
@@ -1116,7 +1046,6 @@ Partial Public Class CustomerForm
                   FreeTextBox3.Visible = True
                   lbl自由名３.Visible = True
 
-                  ' Same caption rule as free item 1, reading gstrFreeLabel(2).
                   If gintUseSname4KyakuKubnFlag = 1 Then
                     lbl自由３.Text = String.Format("{0}*:", gstrFreeLabel(2).Trim())
                   Else
@@ -1155,7 +1084,6 @@ Partial Public Class CustomerForm
                   FreeTextBox4.Visible = True
                   lbl自由名４.Visible = True
 
-                  ' Same caption rule as free item 1, reading gstrFreeLabel(3).
                   If gintUseSname4KyakuKubnFlag = 1 Then
                     FreeLabel4.Text = String.Format("{0}*:", gstrFreeLabel(3).Trim())
                   Else
@@ -1194,7 +1122,6 @@ Partial Public Class CustomerForm
                   FreeTextBox5.Visible = True
                   lbl自由名５.Visible = True
 
-                  ' Same caption rule as free item 1, reading gstrFreeLabel(4).
                   If gintUseSname4KyakuKubnFlag = 1 Then
                     FreeLabel5.Text = String.Format("{0}*:", gstrFreeLabel(4).Trim())
                   Else
@@ -1234,7 +1161,6 @@ Partial Public Class CustomerForm
                   FreeTextBox6.Visible = True
                   lbl自由名６.Visible = True
 
-                  ' Same caption rule as free item 1, reading gstrFreeLabel(5).
                   If gintUseSname4KyakuKubnFlag = 1 Then
                     FreeLabel6.Text = String.Format("{0}*:", gstrFreeLabel(5).Trim())
                   Else
@@ -1259,8 +1185,6 @@ Partial Public Class CustomerForm
 
                 End If
               End If
-            ' Same role as the attribute-tab name item: no gobjKmf flag or tab order is set, and
-            ' mstrMemo2 becomes the caption of the tab this item lands on.
             Case C_顧客名売掛
               lbl顧客名売掛.Visible = False
               txt顧客名売掛.Visible = False
@@ -1400,9 +1324,6 @@ Partial Public Class CustomerForm
 
                 End If
               End If
-            ' The first closing-day row also places two column headings 22 pixels above the row.
-            ' TitleLabel02 sits over the caption column at mintPos1, and TitleLabel12 sits over
-            ' the input column at mintPos2.
             Case C_締日1
               TitleLabel02.Visible = False
               TitleLabel12.Visible = False
@@ -1430,8 +1351,6 @@ Partial Public Class CustomerForm
                   TitleLabel12.Left = .mintPos2
                   ClosingDayTextBox1.Left = .mintPos2
 
-                  ' This later assignment is the one that remains, so the caption shown is the
-                  ' untrimmed mstrName and the trimmed value set above is replaced.
                   lbl締日.Text = .mstrName
 
                   ClosingDayTextBox1.TabIndex = .mintIndex
@@ -1458,7 +1377,6 @@ Partial Public Class CustomerForm
                   lblサイト.Visible = True
                   SiteTextBox1.Visible = True
 
-                  ' As with the mail label, the site caption's Text is not set here.
                   lblサイト.Top = .mintLine
                   SiteTextBox1.Top = .mintLine
 
@@ -1487,9 +1405,6 @@ Partial Public Class CustomerForm
                   TitleLabel22.Visible = True
                   ClosingDayTextBox2.Visible = True
 
-                  ' Closing-day rows 2 to 4 have no caption label. Their heading and box share the
-                  ' column at mintPos2, with the heading 22 pixels above, so they line up under
-                  ' the first row's input.
                   TitleLabel22.Top = .mintLine - 22
                   ClosingDayTextBox2.Top = .mintLine
 
@@ -1506,8 +1421,6 @@ Partial Public Class CustomerForm
 
                 End If
               End If
-            ' Site rows 2 to 4 are a single text box at mintPos2; no label is shown or placed for
-            ' them.
             Case C_サイト2
               SiteTextBox2.Visible = False
               gobjKmf.mbln有効(42) = False
@@ -1633,8 +1546,6 @@ Partial Public Class CustomerForm
 
                 End If
               End If
-            ' Same role as the attribute-tab name item, here naming the tab this item is placed
-            ' on.
             Case C_顧客名その他
               lbl顧客名その他.Visible = False
               txt顧客名その他.Visible = False
@@ -1682,9 +1593,6 @@ Partial Public Class CustomerForm
                   lbl売価区分.Left = .mintPos1
                   txt売価区分.Left = .mintPos2
 
-                  ' A mintPos3 of 0 means no stored column, so the name label butts against the
-                  ' right edge of the code box. Example: mintPos2 120 and a box width of 40 give
-                  ' Left 160.
                   If .mintPos3 <> 0 Then
                     lbl売価区分名.Left = .mintPos3
                   Else
@@ -1887,7 +1795,6 @@ Partial Public Class CustomerForm
                   lblPID.Visible = True
                   TxtPID.Visible = True
 
-                  ' As with the mail label, the caption's Text is not set here.
                   lblPID.Top = .mintLine
                   TxtPID.Top = .mintLine
 
@@ -1918,7 +1825,6 @@ Partial Public Class CustomerForm
                   lblPassword.Visible = True
                   TxtPassword.Visible = True
 
-                  ' As with the mail label, the caption's Text is not set here.
                   lblPassword.Top = .mintLine
                   TxtPassword.Top = .mintLine
 
@@ -1947,8 +1853,6 @@ Partial Public Class CustomerForm
                   lbl累計ﾎﾟｲﾝﾄ.Visible = True
                   txt累計ﾎﾟｲﾝﾄ.Visible = True
 
-                  ' The Visual Basic Trim function returns an empty string when mstrName is
-                  ' Nothing, unlike the .Trim() method used by most other fields.
                   lbl累計ﾎﾟｲﾝﾄ.Text = Trim(.mstrName)
                   lbl累計ﾎﾟｲﾝﾄ.Top = .mintLine
                   txt累計ﾎﾟｲﾝﾄ.Top = .mintLine
@@ -1986,8 +1890,6 @@ Partial Public Class CustomerForm
 
                   lblKFLG.Left = .mintPos1
                   txtKFLG.Left = .mintPos2
-                  ' Same fallback as the price category: with no stored mintPos3, the name label
-                  ' starts where the code box ends.
                   If .mintPos3 <> 0 Then
                     lbl顧客区分名.Left = .mintPos3
                   Else
@@ -2146,8 +2048,6 @@ Partial Public Class CustomerForm
 
                   lbl口座区分_s.Visible = True
                   lbl口座区分_s.Top = .mintLine
-                  ' The fallback here is a fixed 52 pixels past the box's left edge rather than
-                  ' the box width. Example: mintPos2 300 gives Left 352.
                   If .mintPos3 = 0 Then
                     lbl口座区分_s.Left = .mintPos2 + 52
                   Else
@@ -2155,8 +2055,6 @@ Partial Public Class CustomerForm
                   End If
                   tabTemp.Controls.Add(lbl口座区分_s)
 
-                  ' This runs only when the account type field passed the level test, and only
-                  ' after its box and comment label are visible, placed and moved onto tabTemp.
                   Call Sub口座区分_Syori_Main()
 
                 End If
@@ -2222,7 +2120,6 @@ Partial Public Class CustomerForm
               End If
             Case C_NM2
               lbl顧客名2.Visible = False
-              ' As with the history code, mblnChk_Cancel is set whatever the level test decides.
               mblnChk_Cancel = True
               txt顧客名2.Visible = False
               gobjKmf.mbln有効(71) = False
@@ -2615,10 +2512,6 @@ Partial Public Class CustomerForm
 
           '最終表示項目をチェック
           Select Case .mintPage
-            ' Keeps the highest mintIndex seen per page. Example: page 2 items with mintIndex 12,
-            ' 15 and 9 leave mintLastFieldOfAttr at 15. This runs for every item enabled in the
-            ' settings, whether or not the level test showed it, so a tab stays even when all its
-            ' fields are hidden for this user. Items with mintIndex 0 never raise a counter.
             Case 1
               If .mintIndex > mintLastFieldOfMain Then
                 mintLastFieldOfMain = .mintIndex
@@ -2643,8 +2536,6 @@ Partial Public Class CustomerForm
 
     '表示項目の無いタブを削除して、表示エラー対策にしています
     If mintLastFieldOfAttr = 0 Then
-      ' Only the three secondary tabs can be removed here; tabメイン always stays. Removing a page
-      ' also takes away the controls that were moved onto it.
       Tab顧客.TabPages.Remove(tab属性)
     End If
 

@@ -32,11 +32,7 @@ Partial Public Class CustomerForm
         '------------------------------------
         'ADD 2009.09.11
         gobjCommDB.Xml初期設定.Xml担当者 = Format(glngIni担当者, "#0")
-        ' The staff level is formatted with "0", so a level of 3 is stored as "3"; a level of 0
-        ' still gives "0" rather than an empty string.
         gobjCommDB.Xml初期設定.Xml担当Level = Format(gintIni担当Level, "0")
-        ' All three settings are assigned before psb共通終了 is called, so they are already set when
-        ' the shared session ends; keep that order if these lines move.
         gobjCommDB.Xml初期設定.XmlCSV_WRITE_PATHLast = gstrIniCSV_WRITE_PATHLast
         'ページ制御クラス共通終了処理
         gobjCommDB.psb共通終了()
@@ -47,9 +43,6 @@ Partial Public Class CustomerForm
 
             'クラス変数を解放する
             gobjCommDB = Nothing
-            ' These objects are cleared only when glngOutSide_Kmf is 0, the same case in which the
-            ' connection is closed. Any other value leaves the connection and these objects in
-            ' place for the screen that opened the database.
             gobjTenpo = Nothing
             gobjKmf = Nothing
             gobjSKmf = Nothing

@@ -1,8 +1,4 @@
 Namespace H1001BMT
-''' <summary>
-''' Dialog that converts a new customer's old points. Its results are left in mblnOutFlag and
-''' mintNewPoint for whoever opened it.
-''' </summary>
 Public Class FrmH1001BMT_POINT_Chg
 
     Public CustomerNo As Long
@@ -13,10 +9,6 @@ Public Class FrmH1001BMT_POINT_Chg
     Public mintNewPoint As Integer
     Public mintOldPoint As Integer
 
-    ''' <summary>
-    ''' Cleared while the pointer is over either button. Leaving txtIn to click a button then
-    ''' neither recomputes txtOut nor raises the lookup message.
-    ''' </summary>
     Private mblnChk As Boolean = True
 
     Private Sub FrmH1001BMT_POINT_Chg_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
@@ -25,8 +17,6 @@ Public Class FrmH1001BMT_POINT_Chg
         Me.lblTitle.Text = "(" & ModH1001BMT_Main.gstrPoint_Chg & "換算処理) "
         Me.OldPointLabel.Text = "旧" & ModH1001BMT_Main.gstrPoint_Chg
 
-        ' Type 1 keeps points one to one, and type 2 maps them through the table. Any other type
-        ' leaves both boxes empty.
         Select Case ModH1001BMT_Main.gintPoint_ChgType
             Case 1
                 Me.txtIn.Text = Format(Me.mintOldPoint, "0")
@@ -53,10 +43,6 @@ Public Class FrmH1001BMT_POINT_Chg
         End Select
     End Sub
 
-    ''' <summary>
-    ''' Maps an old point value to a new one through gdtbPoint. Its primary key must be the single
-    ''' old-point column, or Find throws.
-    ''' </summary>
     Private Function FncChg_Point(ByVal intInPoint As Integer) As Integer
 
         Dim intOutPoint As Integer
@@ -68,18 +54,15 @@ Public Class FrmH1001BMT_POINT_Chg
         ｽﾄﾘﾝｸﾞ.Append(vbCrLf)
         ｽﾄﾘﾝｸﾞ.Append(vbCrLf)
 
-        ' When no row matches, new equals old, so 120 stays 120.
         intOutPoint = intInPoint
 
         dtrPoint = ModH1001BMT_Main.gdtbPoint.Rows.Find(New Object() {intInPoint})
 
         If dtrPoint Is Nothing Then
-            ' Zero passes through as 0 without the message.
             If intInPoint <> 0 Then
                 MsgBox(ｽﾄﾘﾝｸﾞ.ToString)
             End If
         Else
-            ' A matching row supplies VALUE1, so old 120 with VALUE1 150 gives 150.
             intOutPoint = CInt(dtrPoint.Item("VALUE1"))
         End If
 
@@ -102,14 +85,12 @@ Public Class FrmH1001BMT_POINT_Chg
         ｽﾄﾘﾝｸﾞ2.Append(vbCrLf)
 
         MsgBox(ｽﾄﾘﾝｸﾞ1.ToString & ｽﾄﾘﾝｸﾞ2.ToString)
-        ' False marks that no points were granted.
         Me.mblnOutFlag = False
         Me.Close()
     End Sub
 
     Private Sub btn確定_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn確定.Click
 
-        ' Set before the prompt, so it holds txtOut's value even when the user answers No.
         Me.mintNewPoint = CInt(Val(Me.txtOut.Text))
 
         Dim ｼｮﾘｺﾒﾝﾄ As String
@@ -133,7 +114,6 @@ Public Class FrmH1001BMT_POINT_Chg
         ｼｮﾘﾎﾞﾀﾝ = System.Windows.Forms.MessageBoxButtons.YesNo
         ｼｮﾘｺﾒﾝﾄ = ｽﾄﾘﾝｸﾞ1.ToString & ｽﾄﾘﾝｸﾞ2.ToString
         Dim ret As DialogResult = MessageBox.Show(ｼｮﾘｺﾒﾝﾄ, ｼｮﾘﾀｲﾄﾙ, ｼｮﾘﾎﾞﾀﾝ)
-        ' On No the dialog stays open for another edit.
         If ret = DialogResult.Yes Then
             Me.mblnOutFlag = True
             Me.Close()

@@ -1,8 +1,4 @@
 Namespace H1001BMT
-''' <summary>
-''' Settings screen for customer-master maintenance, kept open only after the supervisor password
-''' check.
-''' </summary>
 Public Class FrmH1001BMT_設定
 
 
@@ -37,13 +33,11 @@ Public Class FrmH1001BMT_設定
         CntFP.mcntFPcolFColor(F終了) = Color.Black
         CntFP.mcntFPcolFColor(F中止) = Color.Red
         CntFP.mcntFPcolFColor(F実行) = Color.DarkGreen
-        ' Index 0 is not copied, and Fkey mirrors slots 1 to 24 as the panel set them.
         For I As Integer = 1 To 24
             Fkey(I) = CntFP.mcntFPintF_FUNC(I)
         Next I
         CntFP.cntsubFP_Disp(1)
 
-        ' Runs last so the header and key panel are drawn before the modal password dialog blocks.
         sub処理開始()
 
     End Sub
@@ -66,7 +60,6 @@ Public Class FrmH1001BMT_設定
         Select Case e
             Case F終了
                 Me.Close()
-            ' F中止 and F実行 are accepted but do nothing here.
             Case F中止
             Case F実行
                 '-実行
@@ -78,7 +71,6 @@ Public Class FrmH1001BMT_設定
 
         gobjPassWord.ShowDialog()
 
-        ' A mismatch closes the form, and a match leaves it open.
         If gobjPassWord.mintPassWord <> ModH1001BMT_Main.gintIniSuperPassWord Then
             MsgBox("パスワードが違います。処理を終了します。")
             Me.Close()

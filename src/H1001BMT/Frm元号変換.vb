@@ -10,8 +10,6 @@ Public Class Frm元号変換
         Me.txtYYYYMMDD.Text = Format(mintInYYYYMMDD, "0000/00/00")
         Call Sub西暦_To_和暦(mintInYYYYMMDD)
 
-        ' Focus is set after the conversion because the conversion and the era change move focus
-        ' elsewhere.
         Me.txtYYYYMMDD.Focus()      '２００３／８／５
         Me.txtYYYYMMDD.SelectAll()  '２００３／８／６
     End Sub
@@ -40,7 +38,6 @@ Public Class Frm元号変換
 
         '元号をデフォルト表示にする 2003/07/24
         Me.cboGengo.SelectedIndex = 0
-        ' With no matching row, the first era stays selected and the year shows 0.
         txtYY.Text = "0"
 
         '修正 2003/07/26
@@ -50,11 +47,7 @@ Public Class Frm元号変換
 
             intYYYYMMDD_FROM = dtRECORD("VALUE1")
             If intYYYYMMDD >= intYYYYMMDD_FROM Then
-                ' Era year is the Western year minus the start year plus one, e.g. start 19890108
-                ' and 20030805 give 2003 - 1989 + 1 = 15.
                 Me.txtYY.Text = Format(intYYYY - CInt(intYYYYMMDD_FROM / 10000) + 1, "#0")
-                ' Combo items must be in the same order as mdtbGENGO rows, because the index is
-                ' used for both.
                 Me.cboGengo.SelectedIndex = intI               '修正・２００３／８／６
                 Me.txtYY.NnsMinValue = 1
                 Me.txtYY.NnsMaxValue = CInt(dtRECORD("VALUE2"))
@@ -94,7 +87,6 @@ Public Class Frm元号変換
         intDD = CInt(Val(Me.txtDD.Text))
 
         dtRECORD = Me.mdtbGENGO.Rows(Me.cboGengo.SelectedIndex)
-        ' This reverses the era year, e.g. 15 + 1989 - 1 = 2003.
         intYYYY = intYY + CInt(CInt(dtRECORD("VALUE1")) / 10000) - 1
         intYYYYMMDD = intYYYY * 10000 + intMM * 100 + intDD
 
