@@ -150,7 +150,7 @@ Partial Public Class CustomerForm
 
 		Dim intYear As Integer                          '有効年数
 		Dim dtmDate As Date                             '入会日（変換後）
-		Dim dtmArifinDate As Date                       '失効日（変換後）
+		Dim dtm失効日 As Date                       '失効日（変換後）
 		intYear = 0
 		'新規の場合のみ設定
 		If mint処理区分 = 新規 Then
@@ -166,8 +166,8 @@ Partial Public Class CustomerForm
 					End If
 				End With
 				'失効日
-				dtmArifinDate = dtmDate.AddYears(intYear)
-				txt有効日.Text = Format(dtmArifinDate, "yyyy/MM/dd")
+				dtm失効日 = dtmDate.AddYears(intYear)
+				txt有効日.Text = Format(dtm失効日, "yyyy/MM/dd")
 			End If
 		End If
 		txt前回ポイント.Text = Format(CInt(Val(mudt項目Data(C_前回ポイント).mstrNewSet)), "###,##0")
@@ -198,7 +198,7 @@ Partial Public Class CustomerForm
 	Private Sub txt入会日_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txt入会日.LostFocus
 		Dim intYear As Integer                          '有効年数
 		Dim dtmDate As Date                             '入会日（変換後）
-		Dim dtmArifinDate As Date                       '失効日（変換後）
+		Dim dtm失効日 As Date                       '失効日（変換後）
 
 		intYear = 0
 		'新規の場合のみ設定
@@ -217,8 +217,8 @@ Partial Public Class CustomerForm
 					End If
 				End With
 				'失効日
-				dtmArifinDate = dtmDate.AddYears(intYear)
-				txt有効日.Text = Format(dtmArifinDate, "yyyy/MM/dd")
+				dtm失効日 = dtmDate.AddYears(intYear)
+				txt有効日.Text = Format(dtm失効日, "yyyy/MM/dd")
 			End If
 		End If
 	End Sub
